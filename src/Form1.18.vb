@@ -8,6 +8,16 @@ Partial Public Class Form1
     Private Juwel As Integer '直近の上昇に要する値
     Private SumJuwel As Integer '累積使用ジュエル値
 
+    ''' <summary>
+    ''' The lowest of the given skill levels.
+    ''' </summary>
+    Private Function Min(ByVal ParamArray Levels() As Integer) As Integer
+        Min = Levels(0)
+        For Each Level As Integer In Levels
+            If Level < Min Then Min = Level
+        Next
+    End Function
+
     'クラスレベルの上昇を補助
     Private Sub ClassNumeric()
 

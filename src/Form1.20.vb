@@ -3,6 +3,21 @@ Option Explicit On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim MemberSelect() As String = {"メンバー1", "メンバー2", "メンバー3", "メンバー4", "メンバー5"}
+    Dim MemberSkill1(31) As Integer
+    Dim MemberSkill2(31) As Integer
+    Dim MemberSkill3(31) As Integer
+    Dim MemberSkill4(31) As Integer
+    Dim MemberSkill5(31) As Integer
+    Dim EnabledMember1(5) As Boolean
+    Dim EnabledMember2(5) As Boolean
+    Dim EnabledMember3(5) As Boolean
+    Dim EnabledMember4(5) As Boolean
+    Dim EnabledMember5(5) As Boolean
+    Dim MemberClassSelect() As Integer = {-1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1}
+    Dim SkillSave(4) As Boolean
+    Dim SaveJuwel As Integer
+
     ''' <summary>
     ''' Copies the editor state into the slot of the member chosen in ComboBox14. Member k uses
     ''' MemberClassSelect(3k) for ComboBox11, 3k+1 for ComboBox12 and 3k+2 for ComboBox13.

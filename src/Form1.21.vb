@@ -58,6 +58,8 @@ Partial Public Class Form1
     Dim JuwelCount As Integer
     Dim BaruharuCount As Integer
     Dim RoundCount As Integer
+    Dim EventMag As Double = 1
+    Dim ReEventMag As Double = 1
     '///////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
 

@@ -1,6 +1,21 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim MainChara() As String = {"キャラ１", "キャラ２", "キャラ３", "キャラ４", "キャラ５", "キャラ６", "キャラ７", "キャラ８"}
+    Dim Point As Decimal
+    Dim Rank As Integer = 1
+    Dim BattleWin As Integer
+    Dim SamaS As Integer
+    Dim PAdvance As Decimal
+    Dim BackOn As Boolean
+    Dim BackCnt As Integer
+    Dim BackPush As Integer
+    Dim BackPoint(5) As Decimal
+    Dim BackBattleWin(5) As Integer
+    Dim BackSamaS(5) As Integer
+    Dim QSave(2) As Decimal
+    Dim QSaveChara As Object
+
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         Dim swep As Object
         swep = ComboBox4.SelectedItem

@@ -2,6 +2,33 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "HPシステム"
+    Dim WorldMap() As String = {"地域１", "地域２", "地域３", "地域４", "地域５", "地域６", "地域７", "地域８", "地域９", "地域１０"}
+    Dim Place0() As String = {"ボス１", "ボス２", "ボス３", "ボス４", "ボス５", "ボス６", "ボス７", "ボス８", "ボス９", "ボス１０", "ボス１１", _
+        "ボス１２", "ボス１３"}
+    Dim Place1() As String = {"ボス１４", "ボス１５", "ボス１６", "ボス１７"}
+    Dim Place2() As String = {"ボス１８", "ボス１９", "ボス２０", "ボス２１", "ボス２２", "ボス２３"}
+    Dim Place3() As String = {"ボス２４", "ボス２５", "ボス２６", "ボス２７", "ボス２８"}
+    Dim Place4() As String = {"ボス２９", "ボス３０", "ボス３１", "ボス３２"}
+    Dim Place5() As String = {"ボス３３", "ボス３４", "ボス３５", "ボス３６", "ボス３７"}
+    Dim Place6() As String = {"ボス３８", "ボス３９", "ボス４０"}
+    Dim Place7() As String = {"ボス４１", "ボス４２", "ボス４３"}
+    Dim Place8() As String = {"ボス４４", "ボス４５", "ボス４６", "ボス４７"}
+    Dim Place9() As String = {"ボス４８", "ボス４９", "ボス５０", "ボス５１", "ボス５２", "サルーイン"}
+    Dim EnemyHP() As Integer = {10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, _
+        10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, _
+        10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, _
+        10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000, 10000}
+    Dim EnemyRank() As Integer = {5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, _
+        5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 5, 8}
+    Dim BaseHP As Integer
+    Dim BaseRank As Integer
+    Dim HPResult As Integer
+    Dim MaxHPResult As Integer
+    Dim MaxSaruinHP As Integer
+    Dim Saruin As Boolean
+    Dim DestinyStone As Integer
+    Dim DSRevise As Integer
+
     '選択依存のHP、ランク
     Private Sub HPshokika()
 

@@ -5,55 +5,55 @@ Partial Public Class Form1
     ''' One table per selectable spell, in the order the names are matched below. Spell49 is the
     ''' fallback for any selection that matches no name.
     ''' </summary>
-    Dim Spell01() As Integer
-    Dim Spell02() As Integer
-    Dim Spell03() As Integer
-    Dim Spell04() As Integer
-    Dim Spell05() As Integer
-    Dim Spell06() As Integer
-    Dim Spell07() As Integer
-    Dim Spell08() As Integer
-    Dim Spell09() As Integer
-    Dim Spell10() As Integer
-    Dim Spell11() As Integer
-    Dim Spell12() As Integer
-    Dim Spell13() As Integer
-    Dim Spell14() As Integer
-    Dim Spell15() As Integer
-    Dim Spell16() As Integer
-    Dim Spell17() As Integer
-    Dim Spell18() As Integer
-    Dim Spell19() As Integer
-    Dim Spell20() As Integer
-    Dim Spell21() As Integer
-    Dim Spell22() As Integer
-    Dim Spell23() As Integer
-    Dim Spell24() As Integer
-    Dim Spell25() As Integer
-    Dim Spell26() As Integer
-    Dim Spell27() As Integer
-    Dim Spell28() As Integer
-    Dim Spell29() As Integer
-    Dim Spell30() As Integer
-    Dim Spell31() As Integer
-    Dim Spell32() As Integer
-    Dim Spell33() As Integer
-    Dim Spell34() As Integer
-    Dim Spell35() As Integer
-    Dim Spell36() As Integer
-    Dim Spell37() As Integer
-    Dim Spell38() As Integer
-    Dim Spell39() As Integer
-    Dim Spell40() As Integer
-    Dim Spell41() As Integer
-    Dim Spell42() As Integer
-    Dim Spell43() As Integer
-    Dim Spell44() As Integer
-    Dim Spell45() As Integer
-    Dim Spell46() As Integer
-    Dim Spell47() As Integer
-    Dim Spell48() As Integer
-    Dim Spell49() As Integer
+    Dim Spell01() As Integer = {1}
+    Dim Spell02() As Integer = {2}
+    Dim Spell03() As Integer = {3}
+    Dim Spell04() As Integer = {4}
+    Dim Spell05() As Integer = {5}
+    Dim Spell06() As Integer = {6}
+    Dim Spell07() As Integer = {7}
+    Dim Spell08() As Integer = {8}
+    Dim Spell09() As Integer = {9}
+    Dim Spell10() As Integer = {10}
+    Dim Spell11() As Integer = {11}
+    Dim Spell12() As Integer = {12}
+    Dim Spell13() As Integer = {13}
+    Dim Spell14() As Integer = {14}
+    Dim Spell15() As Integer = {15}
+    Dim Spell16() As Integer = {16}
+    Dim Spell17() As Integer = {17}
+    Dim Spell18() As Integer = {18}
+    Dim Spell19() As Integer = {19}
+    Dim Spell20() As Integer = {20}
+    Dim Spell21() As Integer = {21}
+    Dim Spell22() As Integer = {22}
+    Dim Spell23() As Integer = {23}
+    Dim Spell24() As Integer = {24}
+    Dim Spell25() As Integer = {25}
+    Dim Spell26() As Integer = {26}
+    Dim Spell27() As Integer = {27}
+    Dim Spell28() As Integer = {28}
+    Dim Spell29() As Integer = {29}
+    Dim Spell30() As Integer = {30}
+    Dim Spell31() As Integer = {31}
+    Dim Spell32() As Integer = {32}
+    Dim Spell33() As Integer = {33}
+    Dim Spell34() As Integer = {34}
+    Dim Spell35() As Integer = {35}
+    Dim Spell36() As Integer = {36}
+    Dim Spell37() As Integer = {37}
+    Dim Spell38() As Integer = {38}
+    Dim Spell39() As Integer = {39}
+    Dim Spell40() As Integer = {40}
+    Dim Spell41() As Integer = {41}
+    Dim Spell42() As Integer = {42}
+    Dim Spell43() As Integer = {43}
+    Dim Spell44() As Integer = {44}
+    Dim Spell45() As Integer = {45}
+    Dim Spell46() As Integer = {46}
+    Dim Spell47() As Integer = {47}
+    Dim Spell48() As Integer = {48}
+    Dim Spell49() As Integer = {0}
 
     ''' <summary>
     ''' Spellset holds a copy of the first spell's table and Spellmix1 a copy of the second's.
@@ -69,20 +69,23 @@ Partial Public Class Form1
     ''' Spellweapon1 to Spellweapon6 serve the six weapon-using blocks of spells. Spellweapon0 fills
     ''' the list while it is disabled.
     ''' </summary>
-    Dim Spellweapon0() As String
-    Dim Spellweapon1() As String
-    Dim Spellweapon2() As String
-    Dim Spellweapon3() As String
-    Dim Spellweapon4() As String
-    Dim Spellweapon5() As String
-    Dim Spellweapon6() As String
+    Dim Spellweapon0() As String = {"未使用"}
+    Dim Spellweapon1() As String = {"未使用", "炎のロッド", "フランベルジュ"}
+    Dim Spellweapon2() As String = {"未使用", "水竜剣", "アイスソード", "ウコムの鉾"}
+    Dim Spellweapon3() As String = {"未使用", "翼の槍", "竜槍マリストリク"}
+    Dim Spellweapon4() As String = {"未使用", "大地の剣", "大陸蛇の杖", "君主の大斧"}
+    Dim Spellweapon5() As String = {"未使用", "幻獣剣", "オウルの杖"}
+    Dim Spellweapon6() As String = {"未使用", "メイジスタッフ", "ブリムスラーブス", "竜槍ケレンドロウズ"}
 
     Dim CustomPow As Integer
 
     ''' <summary>
     ''' Custom(0) is the entry the custom power box returns to whenever the first spell changes.
     ''' </summary>
-    Dim Custom() As String
+    Dim Custom() As String = {"なし", "リガウ鋼", "廃石（１）", "－－－－－－", "青銅", "ローザリア鋼", "ヴェルニー", "蒼鉛", "純金", "魔草の種子", _
+        "ペギークリスタル", "甲獣のカラ", "鋼糸（こうし）", "怪魚の石鱗", "精霊銀プレート", "自然銀", "ガーラル", "廃石（２）", "白青", "樹精結晶", "奇岩獣の外皮", _
+        "エレクトラム", "粘糸", "南方鉄", "廃石（３）", "朱砂", "デッドストーン", "黒鋼", "魔獣の牙", "風切", "ウィンドシェル", "廃石（４）", "エレメンタルコア", _
+        "隕鉄", "白鉄鉱", "強化翼片", "冥界毒爪", "廃石（５）", "廃石（７）", "ダーククリスタル", "アビスクリスタル", "廃石（６）"}
 
     Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
     Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
@@ -434,6 +437,24 @@ Partial Public Class Form1
                 NumericUpDown2.Minimum = 0
         End Select
 
+    End Sub
+
+    ''' <summary>
+    ''' Fills the lists once InitializeComponent has created them.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Spells() As String = {"ヘルファイア", "生命の炎", "セルフバーニング", "エレメンタル（火）", "火の鳥", "リヴァイヴァ", "癒しの水", _
+            "ウォーターガン", "浄化の水", "エレメンタル（水）", "タイムディシーバー", "時間凍結", "ウインドカッター", "弓力倍増", "ブラッドフリーズ", "エレメンタル（風）", _
+            "ミサイルガード", "吹雪", "ロッククラッシュ", "カモフラージュ", "アースハンド", "エレメンタル（土）", "クラック", "イージスの盾", "火幻術", "氷幻術", _
+            "雷幻術", "破幻術", "睡夢術", "幻体戦士術", "エナジーボルト", "ウェポンブレス", "アーマーブレス", "スペルエンハンス", "ショックウェイヴ", "サイコブラスト", _
+            "サンライトアロー", "ムーンライトヒール", "スターライトビット", "アースライトバインド", "スターライトFS", "コズミックタイド", "防御法", "精神法", "腕力法", _
+            "生命波動", "集気法", "覚醒印"}
+        ComboBox1.Items.AddRange(Spells)
+        ComboBox2.Items.AddRange(Spells)
+        ComboBox3.Items.AddRange(Spells)
+        ComboBox5.Items.AddRange(Custom)
+        ComboBox6.Items.AddRange(MainChara)
+        ComboBox8.Items.AddRange(WorldMap)
     End Sub
 
 End Class
