@@ -4,7 +4,7 @@ Partial Public Class Form1
     Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
     Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
 
-    Dim Spellmix2() As Integer
+    Dim Spellmix2() As Integer = {0}
     Dim SkillLv1 As Integer
     Dim SkillLv2 As Integer
     Dim SkillLv3 As Integer
@@ -170,5 +170,51 @@ Partial Public Class Form1
             Case 5 : SkillLv3 = 5
         End Select
     End Sub
+
+    ''' <summary>
+    ''' Reports the synthesis that the tab's controls describe. A spell box left on Spell49 (number
+    ''' 0) gives only the prompt of the box to fill.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Spellset(0) = 0 Then
+            TextBox1.Text = "ベース術を選択"
+            Exit Sub
+        ElseIf Spellmix1(0) = 0 Then
+            TextBox1.Text = "追加術１を選択"
+            Exit Sub
+        ElseIf SelectMix = 1 AndAlso Spellmix2(0) = 0 Then
+            TextBox1.Text = "追加術２を選択"
+            Exit Sub
+        End If
+
+        TextBox1.Text = "ベース術 " & ComboBox1.SelectedItem & " " & SpellSchool(Spellset(0)) & " Lv" & SkillLv1 & vbCrLf & _
+            "追加術１ " & ComboBox2.SelectedItem & " " & SpellSchool(Spellmix1(0)) & " Lv" & SkillLv2 & vbCrLf
+        If SelectMix = 1 Then
+            TextBox1.AppendText("追加術２ " & ComboBox3.SelectedItem & " " & SpellSchool(Spellmix2(0)) & " Lv" & SkillLv3 & vbCrLf)
+        End If
+        If Spellwep = 1 Then
+            TextBox1.AppendText("術具 " & ComboBox4.SelectedItem & " Lv" & NumericUpDown5.Value & vbCrLf & _
+                "補強素材 " & ComboBox5.SelectedItem & " " & CustomPow & vbCrLf)
+        End If
+        TextBox1.AppendText("クラスLv " & NumericUpDown4.Value & vbCrLf)
+        If CheckBox1.Checked Then TextBox1.AppendText("巨人の里利用" & vbCrLf)
+        If CheckBox2.Checked Then TextBox1.AppendText("１０術確保" & vbCrLf)
+    End Sub
+
+    ''' <summary>
+    ''' The school of a spell number, in the blocks of six that the handlers above use.
+    ''' </summary>
+    Private Function SpellSchool(ByVal number As Integer) As String
+        Select Case number
+            Case 1 To 6 : Return "火術"
+            Case 7 To 12 : Return "水術"
+            Case 13 To 18 : Return "風術"
+            Case 19 To 24 : Return "土術"
+            Case 25 To 30 : Return "幻術"
+            Case 31 To 36 : Return "魔術"
+            Case 37 To 42 : Return "光術"
+            Case Else : Return "気術"
+        End Select
+    End Function
 
 End Class

@@ -59,8 +59,8 @@ Partial Public Class Form1
     ''' Spellset holds a copy of the first spell's table and Spellmix1 a copy of the second's.
     ''' Element 0 of each decides the rule group in the handlers below.
     ''' </summary>
-    Dim Spellset() As Integer
-    Dim Spellmix1() As Integer
+    Dim Spellset() As Integer = {0}
+    Dim Spellmix1() As Integer = {0}
 
     Dim SelectMix As Integer
     Dim Spellwep As Integer
