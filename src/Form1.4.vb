@@ -224,7 +224,7 @@ Partial Public Class Form1
     ''' Button10 table, including the TextBox5 counter. Any change to a button's table has to be
     ''' made here as well.
     ''' </summary>
-    Private Sub TextBox2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyUp
         If e.KeyCode = Keys.Enter Then
             Select Case TextBox2.Text
                 Case Is = "1"

@@ -1,5 +1,8 @@
+Imports System.Reflection
+
 ''' <summary>
-''' Opens the main form as the program does and shows the tab under test.
+''' Opens the main form as the program does and shows the tab under test, and raises the key
+''' events that a user's typing raises.
 ''' </summary>
 Module Program
     Function Open(ByVal tab As Integer) As WindowsApplication1.Form1
@@ -9,4 +12,20 @@ Module Program
         Application.DoEvents()
         Return form
     End Function
+
+    ''' <summary>Types the text into the box and releases Enter, as KeyUp handlers see it.</summary>
+    Sub EnterUp(ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        Raise(box, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>Types the text into the box and presses Enter, as KeyPress handlers see it.</summary>
+    Sub EnterPress(ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    Private Sub Raise(ByVal box As Control, ByVal method As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, New Object() {args})
+    End Sub
 End Module
