@@ -869,10 +869,10 @@ Partial Public Class Form1
         End If
         TextBox6.Text = HPResult
         If ComboBox7.SelectedItem = Place9(5) Then  'サルーインのみデミアンHP表示
-            ' The second HP is 29 percent of the boss HP with the fraction dropped. Example: 12600
-            ' gives 3654.
-            TextBox13.Text = Math.Truncate(HPResult * 0.29)
-            MaxSaruinHP = Math.Truncate(HPResult * 0.29)
+            ' The second HP is 29 percent of the boss HP with the fraction dropped, in whole
+            ' numbers so that no rounding of 0.29 loses a point. Example: 12600 gives 3654.
+            TextBox13.Text = HPResult * 29 \ 100
+            MaxSaruinHP = HPResult * 29 \ 100
         End If
         MaxHPResult = HPResult
         Saruin = False
