@@ -5,7 +5,9 @@ Partial Public Class Form1
     ''' Must hold at least 20 entries before Ryoutetaiken runs. It reads indexes 0 to 19 and throws
     ''' if the array is Nothing or shorter.
     ''' </summary>
-    Dim Waza07() As String
+    Dim Waza07() As String = {"両手大剣技1", "両手大剣技2", "両手大剣技3", "両手大剣技4", "両手大剣技5", "両手大剣技6", "両手大剣技7", "両手大剣技8", _
+        "両手大剣技9", "両手大剣技10", "両手大剣技11", "両手大剣技12", "両手大剣技13", "両手大剣技14", "両手大剣技15", "両手大剣技16", "両手大剣技17", _
+        "両手大剣技18", "両手大剣技19", "両手大剣技20"}
 #Region "コンポーネント"
 
 #End Region

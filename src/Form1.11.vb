@@ -5,7 +5,8 @@ Partial Public Class Form1
     ''' Katana reads indexes 0 to 19 of this array, so it must hold at least 20 names before Katana
     ''' runs. Nothing here throws, and a shorter array throws once a Case past its end is evaluated.
     ''' </summary>
-    Dim Waza08() As String
+    Dim Waza08() As String = {"刀技1", "刀技2", "刀技3", "刀技4", "刀技5", "刀技6", "刀技7", "刀技8", "刀技9", "刀技10", "刀技11", _
+        "刀技12", "刀技13", "刀技14", "刀技15", "刀技16", "刀技17", "刀技18", "刀技19", "刀技20"}
 #Region "刀"
     ''' <summary>
     ''' Fills TextBox10 with the techniques the selected one is learned from and TextBox11 with
@@ -44,7 +45,7 @@ Partial Public Class Form1
                 ' One technique can need different levels from different sources, such as 54 from
                 ' Waza08(0) but 49 from the others.
                 TextBox10.Text = Waza08(0) & " 54" & vbCrLf & Waza08(1) & " 49" & vbCrLf & Waza08(9) & " 49" & vbCrLf & Waza08(12) & " 49" & vbCrLf & Waza08(16) & " 49" & vbCrLf & Waza08(17) & " 49"
-                TextBox11.Text = Waza08(3) & " 47" & vbCrLf & Waza08(5) & " 41" & vbCrLf & Waza08(9) & " 27" & vbCrLf & Waza08(10) & " 34" & vbCrLf & Waza08(12) & " 51" & vbCrLf & Waza08(13) & " 49" & vbCrLf & Waza08(14) & " 52" & vbCrLf & Waza08(17) & " 35" & vbCrLf & Waza08(18) & " 46" & vbCrLf & Waza08(19) & " 52"
+                TextBox11.Text = Waza08(3) & " 47" & vbCrLf & Waza08(5) & " 41" & vbCrLf & Waza08(9) & " 27" & vbCrLf & Waza08(11) & " 34" & vbCrLf & Waza08(12) & " 51" & vbCrLf & Waza08(13) & " 49" & vbCrLf & Waza08(14) & " 52" & vbCrLf & Waza08(17) & " 35" & vbCrLf & Waza08(18) & " 46" & vbCrLf & Waza08(19) & " 52"
             Case Waza08(7)
                 TextBox10.Text = Waza08(0) & " 44" & vbCrLf & Waza08(2) & " 40"
                 TextBox11.Text = Waza08(3) & " 47"

@@ -6,7 +6,9 @@ Partial Public Class Form1
     ''' Case tests run top to bottom, so a shorter array throws only once a selection gets past its
     ''' last index.
     ''' </summary>
-    Dim Waza09 As String()
+    Dim Waza09 As String() = {"両手斧技1", "両手斧技2", "両手斧技3", "両手斧技4", "両手斧技5", "両手斧技6", "両手斧技7", "両手斧技8", _
+        "両手斧技9", "両手斧技10", "両手斧技11", "両手斧技12", "両手斧技13", "両手斧技14", "両手斧技15", "両手斧技16", "両手斧技17", "両手斧技18", _
+        "両手斧技19"}
 
     ''' <summary>
     ''' Fills TextBox10 with the techniques that lead to the selected one, and TextBox11 with the

@@ -6,12 +6,14 @@ Partial Public Class Form1
     ''' entries or IndexOutOfRangeException is thrown, and an unfilled array throws
     ''' NullReferenceException.
     ''' </summary>
-    Private Waza10() As String
+    Private Waza10() As String = {"杖技1", "杖技2", "杖技3", "杖技4", "杖技5", "杖技6", "杖技7", "杖技8", "杖技9", "杖技10", _
+        "杖技11", "杖技12", "杖技13", "杖技14", "杖技15", "杖技16", "杖技17", "杖技18", "杖技19"}
     ''' <summary>
     ''' Dasou reads indices 0 through 19 of this array, so it needs at least 20 entries and must be
     ''' filled before Dasou runs.
     ''' </summary>
-    Private Waza11() As String
+    Private Waza11() As String = {"打槍技1", "打槍技2", "打槍技3", "打槍技4", "打槍技5", "打槍技6", "打槍技7", "打槍技8", "打槍技9", _
+        "打槍技10", "打槍技11", "打槍技12", "打槍技13", "打槍技14", "打槍技15", "打槍技16", "打槍技17", "打槍技18", "打槍技19", "打槍技20"}
 
     ''' <summary>
     ''' Shows the Waza10 entries that the item picked in ComboBox10 is learned from in TextBox10,
@@ -188,7 +190,7 @@ Partial Public Class Form1
                 Waza10(17) + " 63"
             Case Waza10(16)
                 TextBox10.Text = Waza10(2) + " 35" + vbCrLf +
-                Waza10(13) + " 32"
+                Waza10(14) + " 32"
                 TextBox11.Text = Waza10(9) + " 26" + vbCrLf +
                 Waza10(10) + " 47" + vbCrLf +
                 Waza10(12) + " 26" + vbCrLf +

@@ -6,7 +6,8 @@ Partial Public Class Form1
     ''' least 20 entries, or an IndexOutOfRangeException is thrown once a case reaches a missing
     ''' index.
     ''' </summary>
-    Dim Waza12() As String
+    Dim Waza12() As String = {"衝槍技1", "衝槍技2", "衝槍技3", "衝槍技4", "衝槍技5", "衝槍技6", "衝槍技7", "衝槍技8", "衝槍技9", _
+        "衝槍技10", "衝槍技11", "衝槍技12", "衝槍技13", "衝槍技14", "衝槍技15", "衝槍技16", "衝槍技17", "衝槍技18", "衝槍技19", "衝槍技20"}
 
     ''' <summary>
     ''' Fills both text boxes for the technique picked in ComboBox10. There is no Case Else, so an

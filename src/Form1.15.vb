@@ -6,12 +6,15 @@ Partial Public Class Form1
     ''' entries, and the order of the names decides which technique each index in the tables stands
     ''' for.
     ''' </summary>
-    Dim Waza13() As String
+    Dim Waza13() As String = {"弓技1", "弓技2", "弓技3", "弓技4", "弓技5", "弓技6", "弓技7", "弓技8", "弓技9", "弓技10", "弓技11", _
+        "弓技12", "弓技13", "弓技14", "弓技15", "弓技16", "弓技17", "弓技18", "弓技19", "弓技20"}
     ''' <summary>
     ''' Taijutsu reads indexes 0 to 20, so this needs at least 21 entries, in the order the tables
     ''' below assume.
     ''' </summary>
-    Dim Waza14() As String
+    Dim Waza14() As String = {"体術技1", "体術技2", "体術技3", "体術技4", "体術技5", "体術技6", "体術技7", "体術技8", "体術技9", _
+        "体術技10", "体術技11", "体術技12", "体術技13", "体術技14", "体術技15", "体術技16", "体術技17", "体術技18", "体術技19", "体術技20", _
+        "体術技21"}
 
     ''' <summary>
     ''' Holds the monster list for the family picked with the radio buttons.

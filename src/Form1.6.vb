@@ -5,16 +5,20 @@ Partial Public Class Form1
     ''' A Skill index picks the method that runs in the handler below, so reordering Skill changes
     ''' which weapon each method serves.
     ''' </summary>
-    Dim Skill() As String
+    Dim Skill() As String = {"細剣", "小型剣", "長剣", "大型剣", "曲刀", "片手斧", "棍棒", "両手大剣", "刀", "両手斧", "杖", "打槍", "衝槍", "弓", "体術"}
     ''' <summary>
     ''' The index order here is fixed by the numbers written in Hosoken, and inserting an entry
     ''' would shift every link after it.
     ''' </summary>
-    Dim Waza00() As String
+    Dim Waza00() As String = {"細剣技1", "細剣技2", "細剣技3", "細剣技4", "細剣技5", "細剣技6", "細剣技7", "細剣技8", "細剣技9", _
+        "細剣技10", "細剣技11", "細剣技12", "細剣技13", "細剣技14", "細剣技15", "細剣技16", "細剣技17", "細剣技18", "細剣技19", "細剣技20", _
+        "細剣技21"}
     ''' <summary>
     ''' The same rule applies here: Kogataken hard-codes indices up to 20.
     ''' </summary>
-    Dim Waza01() As String
+    Dim Waza01() As String = {"小型剣技1", "小型剣技2", "小型剣技3", "小型剣技4", "小型剣技5", "小型剣技6", "小型剣技7", "小型剣技8", _
+        "小型剣技9", "小型剣技10", "小型剣技11", "小型剣技12", "小型剣技13", "小型剣技14", "小型剣技15", "小型剣技16", "小型剣技17", "小型剣技18", _
+        "小型剣技19", "小型剣技20", "小型剣技21"}
 
     Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox

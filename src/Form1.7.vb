@@ -8,13 +8,16 @@ Partial Public Class Form1
     ''' Select Case takes the first Case that matches, so a repeated name would always show the
     ''' lists of its lower position.
     ''' </summary>
-    Dim Waza02 As String()
+    Dim Waza02 As String() = {"長剣技1", "長剣技2", "長剣技3", "長剣技4", "長剣技5", "長剣技6", "長剣技7", "長剣技8", "長剣技9", _
+        "長剣技10", "長剣技11", "長剣技12", "長剣技13", "長剣技14", "長剣技15", "長剣技16", "長剣技17", "長剣技18", "長剣技19", "長剣技20"}
 
     ''' <summary>
     ''' Technique names for the class handled by Oogataken, with the same rules as Waza02: assigned
     ''' first, positions 0 through 19 read, and names distinct.
     ''' </summary>
-    Dim Waza03 As String()
+    Dim Waza03 As String() = {"大型剣技1", "大型剣技2", "大型剣技3", "大型剣技4", "大型剣技5", "大型剣技6", "大型剣技7", "大型剣技8", _
+        "大型剣技9", "大型剣技10", "大型剣技11", "大型剣技12", "大型剣技13", "大型剣技14", "大型剣技15", "大型剣技16", "大型剣技17", "大型剣技18", _
+        "大型剣技19", "大型剣技20"}
 
     ''' <summary>
     ''' Shows the links for the technique selected in ComboBox10, using the Waza02 names. TextBox10
@@ -179,7 +182,7 @@ Partial Public Class Form1
                                & Waza02(4) & " 25" & vbCrLf _
                                & Waza02(7) & " 25"
                 TextBox11.Text = Waza02(4) & " 23" & vbCrLf _
-                               & Waza02(8) & " 21" & vbCrLf _
+                               & Waza02(7) & " 21" & vbCrLf _
                                & Waza02(17) & " 34" & vbCrLf _
                                & Waza02(19) & " 46"
             Case Waza02(17)
@@ -250,7 +253,7 @@ Partial Public Class Form1
             Case Waza03(2)
                 TextBox10.Text = Waza03(0) & " 21" & vbCrLf _
                                & Waza03(4) & " 19" & vbCrLf _
-                               & Waza03(14) & " 19"
+                               & Waza03(15) & " 19"
                 TextBox11.Text = Waza03(1) & " 28" & vbCrLf _
                                & Waza03(3) & " 29" & vbCrLf _
                                & Waza03(7) & " 58" & vbCrLf _

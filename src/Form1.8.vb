@@ -5,12 +5,14 @@ Partial Public Class Form1
     ''' Skill names for 曲刀. Kyokutou reads indices 0 to 18, so the array needs at least 19 entries
     ''' before it runs, or indexing throws.
     ''' </summary>
-    Dim Waza04() As String
+    Dim Waza04() As String = {"曲刀技1", "曲刀技2", "曲刀技3", "曲刀技4", "曲刀技5", "曲刀技6", "曲刀技7", "曲刀技8", "曲刀技9", _
+        "曲刀技10", "曲刀技11", "曲刀技12", "曲刀技13", "曲刀技14", "曲刀技15", "曲刀技16", "曲刀技17", "曲刀技18", "曲刀技19"}
     ''' <summary>
     ''' Skill names for 片手斧. Katateono reads indices 0 to 17, so the array needs at least 18
     ''' entries.
     ''' </summary>
-    Dim Waza05() As String
+    Dim Waza05() As String = {"片手斧技1", "片手斧技2", "片手斧技3", "片手斧技4", "片手斧技5", "片手斧技6", "片手斧技7", "片手斧技8", _
+        "片手斧技9", "片手斧技10", "片手斧技11", "片手斧技12", "片手斧技13", "片手斧技14", "片手斧技15", "片手斧技16", "片手斧技17", "片手斧技18"}
 
     ''' <summary>
     ''' Every branch writes both boxes, so an empty string clears text left from the previous pick.

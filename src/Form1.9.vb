@@ -6,7 +6,8 @@ Partial Public Class Form1
     ''' shifts every pairing below, and fewer than 20 entries makes Konbou throw
     ''' IndexOutOfRangeException.
     ''' </summary>
-    Dim Waza06() As String
+    Dim Waza06() As String = {"棍棒技1", "棍棒技2", "棍棒技3", "棍棒技4", "棍棒技5", "棍棒技6", "棍棒技7", "棍棒技8", "棍棒技9", _
+        "棍棒技10", "棍棒技11", "棍棒技12", "棍棒技13", "棍棒技14", "棍棒技15", "棍棒技16", "棍棒技17", "棍棒技18", "棍棒技19", "棍棒技20"}
 
     ''' <summary>
     ''' Fills TextBox10 with the techniques that lead to the selected one and TextBox11 with those

@@ -455,6 +455,7 @@ Partial Public Class Form1
         ComboBox5.Items.AddRange(Custom)
         ComboBox6.Items.AddRange(MainChara)
         ComboBox8.Items.AddRange(WorldMap)
+        ComboBox9.Items.AddRange(Skill)
     End Sub
 
 End Class
