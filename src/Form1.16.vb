@@ -4,7 +4,7 @@ Partial Public Class Form1
     '第七節・その他
 
     '習得スキルのリスト
-    Dim LearnSkill() As Integer
+    Dim LearnSkill(31) As Integer
 
     ''' <summary>
     ''' ClassReset and LearnedSkill both treat TextBox15 through TextBox46 as one block of 32 boxes.

@@ -12,19 +12,22 @@ Partial Public Class Form1
     ''' Class names are matched by value against the selected item. Indices 1 to 38 are used, so the
     ''' array needs at least 39 elements.
     ''' </summary>
-    Dim CharaClass() As String
+    Dim CharaClass() As String = {"", "クラス1", "クラス2", "クラス3", "クラス4", "クラス5", "クラス6", "クラス7", "クラス8", "クラス9", _
+        "クラス10", "クラス11", "クラス12", "クラス13", "クラス14", "クラス15", "クラス16", "クラス17", "クラス18", "クラス19", "クラス20", _
+        "クラス21", "クラス22", "クラス23", "クラス24", "クラス25", "クラス26", "クラス27", "クラス28", "クラス29", "クラス30", "クラス31", _
+        "クラス32", "クラス33", "クラス34", "クラス35", "クラス36", "クラス37", "クラス38"}
     ''' <summary>
     ''' One 0/1 flag per skill, indexed 0 to 31. Skill index s is shown in the text box numbered s +
     ''' 15.
     ''' </summary>
-    Dim PassLearnSkill() As Integer
-    Dim SenceOfSkill() As Integer
+    Dim PassLearnSkill(31) As Integer
+    Dim SenceOfSkill(31) As Integer
     Dim MemberSkillSet As Integer  '最終習得技能一覧
     ''' <summary>
     ''' Records the enabled state of the selection controls by fixed index. Index 2 is
     ''' NumericUpDown8 (see ComboBox12_SelectedIndexChanged).
     ''' </summary>
-    Dim EnabledCheck() As Boolean
+    Dim EnabledCheck(5) As Boolean
 
     ''' <summary>
     ''' Runs on every class pick. Starting skills are set only while MemberSkillSet is 0, but the

@@ -124,10 +124,10 @@ Partial Public Class Form1
                     NumericUpDown8.Minimum = Min(LearnSkill(0), LearnSkill(26), LearnSkill(28)) + 1
                 End If
             Case CharaClass(17)
-                If LearnSkill(4) = 5 AndAlso LearnSkill(8) = 5 AndAlso LearnSkill(15) = 5 AndAlso LearnSkill(20) = 5 AndAlso LearnSkill(26) = 5 Then
+                If LearnSkill(4) = 5 AndAlso LearnSkill(8) = 5 AndAlso LearnSkill(14) = 5 AndAlso LearnSkill(20) = 5 AndAlso LearnSkill(26) = 5 Then
                     Button28.Enabled = False
                 Else
-                    NumericUpDown8.Minimum = Min(LearnSkill(4), LearnSkill(8), LearnSkill(15), LearnSkill(20), LearnSkill(26)) + 1
+                    NumericUpDown8.Minimum = Min(LearnSkill(4), LearnSkill(8), LearnSkill(14), LearnSkill(20), LearnSkill(26)) + 1
                 End If
             Case CharaClass(18)
                 If LearnSkill(12) = 5 AndAlso LearnSkill(13) = 5 AndAlso LearnSkill(17) = 5 AndAlso LearnSkill(21) = 5 AndAlso LearnSkill(30) = 5 Then

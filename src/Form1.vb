@@ -456,6 +456,15 @@ Partial Public Class Form1
         ComboBox6.Items.AddRange(MainChara)
         ComboBox8.Items.AddRange(WorldMap)
         ComboBox9.Items.AddRange(Skill)
+        For i As Integer = 1 To 38
+            ComboBox11.Items.Add(CharaClass(i))
+            If i <= 29 Then ComboBox12.Items.Add(CharaClass(i))
+        Next
+        ComboBox13.Items.AddRange(New String() {"細剣", "小型剣", "長剣", "大型剣", "曲刀", "片手斧", "棍棒", "両手大剣", "刀", _
+            "両手斧", "杖", "打槍", "衝槍", "弓", "体術", "盾", "火術法", "水術法", "風術法", "土術法", "幻術法", "魔術法", "光術法", "闇術法", _
+            "気術法", "邪術法", "サーチ", "発掘", "ﾏﾆﾋﾟｭﾚｰｼｮﾝ", "サバイバル", "隠遁", "交渉"})
+        ComboBox14.Items.AddRange(MemberSelect)
+        Button30_Click(Me, EventArgs.Empty)
     End Sub
 
 End Class
