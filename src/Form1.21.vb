@@ -27,37 +27,41 @@ Partial Public Class Form1
     ''' One flag per event, True when done. The groups hold 7, 11, 10, 2, 6, 5, 2, 2, 3 and 6 flags,
     ''' 54 in all, and every save and load loop relies on these sizes.
     ''' </summary>
-    Dim EventCheck1() As Boolean
-    Dim EventCheck2() As Boolean
-    Dim EventCheck3() As Boolean
-    Dim EventCheck4() As Boolean
-    Dim EventCheck5() As Boolean
-    Dim EventCheck6() As Boolean
-    Dim EventCheck7() As Boolean
-    Dim EventCheck8() As Boolean
-    Dim EventCheck9() As Boolean
-    Dim EventCheck10() As Boolean
+    Dim EventCheck1(6) As Boolean
+    Dim EventCheck2(10) As Boolean
+    Dim EventCheck3(9) As Boolean
+    Dim EventCheck4(1) As Boolean
+    Dim EventCheck5(5) As Boolean
+    Dim EventCheck6(4) As Boolean
+    Dim EventCheck7(1) As Boolean
+    Dim EventCheck8(1) As Boolean
+    Dim EventCheck9(2) As Boolean
+    Dim EventCheck10(5) As Boolean
 
     ''' <summary>
     ''' Event names, indexed like the EventCheck arrays.
     ''' </summary>
-    Dim EventReset1() As String
-    Dim EventReset2() As String
-    Dim EventReset3() As String
-    Dim EventReset4() As String
-    Dim EventReset5() As String
-    Dim EventReset6() As String
-    Dim EventReset7() As String
-    Dim EventReset8() As String
-    Dim EventReset9() As String
-    Dim EventReset10() As String
+    Dim EventReset1() As String = {"地域１イベント1", "地域１イベント2", "地域１イベント3", "地域１イベント4", "地域１イベント5", "地域１イベント6", _
+        "地域１イベント7"}
+    Dim EventReset2() As String = {"地域２イベント1", "地域２イベント2", "地域２イベント3", "地域２イベント4", "地域２イベント5", "地域２イベント6", _
+        "地域２イベント7", "地域２イベント8", "地域２イベント9", "地域２イベント10", "地域２イベント11"}
+    Dim EventReset3() As String = {"地域３イベント1", "地域３イベント2", "地域３イベント3", "地域３イベント4", "地域３イベント5", "地域３イベント6", _
+        "地域３イベント7", "地域３イベント8", "地域３イベント9", "地域３イベント10"}
+    Dim EventReset4() As String = {"地域４イベント1", "地域４イベント2"}
+    Dim EventReset5() As String = {"地域５イベント1", "地域５イベント2", "地域５イベント3", "地域５イベント4", "地域５イベント5", "地域５イベント6"}
+    Dim EventReset6() As String = {"地域６イベント1", "地域６イベント2", "地域６イベント3", "地域６イベント4", "地域６イベント5"}
+    Dim EventReset7() As String = {"地域７イベント1", "地域７イベント2"}
+    Dim EventReset8() As String = {"地域８イベント1", "地域８イベント2"}
+    Dim EventReset9() As String = {"地域９イベント1", "地域９イベント2", "地域９イベント3"}
+    Dim EventReset10() As String = {"地域１０イベント1", "地域１０イベント2", "地域１０イベント3", "地域１０イベント4", "地域１０イベント5", _
+        "地域１０イベント6"}
 
     ''' <summary>
     ''' These counts are kept per slot in My.Settings, not in the slot's CSV file.
     ''' </summary>
     Dim JuwelCount As Integer
     Dim BaruharuCount As Integer
-    Dim RoundCount As Integer
+    Dim RoundCount As Integer = 1
     Dim EventMag As Double = 1
     Dim ReEventMag As Double = 1
     '///////////////////////////////////////////////////////////////////////////////////////////////

@@ -465,6 +465,9 @@ Partial Public Class Form1
             "気術法", "邪術法", "サーチ", "発掘", "ﾏﾆﾋﾟｭﾚｰｼｮﾝ", "サバイバル", "隠遁", "交渉"})
         ComboBox14.Items.AddRange(MemberSelect)
         Button30_Click(Me, EventArgs.Empty)
+        ComboBox15.Items.AddRange(WorldMap)
+        ' ALL CLEAR gives each EventList its own copy of its EventReset.
+        Button35_Click(Me, EventArgs.Empty)
     End Sub
 
 End Class
