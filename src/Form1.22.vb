@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' types, 4 the base magic value and 5 to 9 the elemental types. CustomDef and DMdef hold one
     ''' pair per slot from Def6 to Def9: the even entry for physical, the odd entry for magic.
     ''' </summary>
-    Dim Def1(), Def2(), Def3(), Def4(), Def5(), Def6(), Def7(), Def8(), Def9(), Def10(), Def11(), CustomDef(), DMdef() As Integer
+    Dim Def1(9), Def2(9), Def3(9), Def4(9), Def5(9), Def6(9), Def7(9), Def8(9), Def9(9), Def10(9), Def11(9), CustomDef(7), DMdef(7) As Integer
 
     Friend WithEvents ComboBox26 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox25 As System.Windows.Forms.ComboBox

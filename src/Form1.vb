@@ -468,6 +468,30 @@ Partial Public Class Form1
         ComboBox15.Items.AddRange(WorldMap)
         ' ALL CLEAR gives each EventList its own copy of its EventReset.
         Button35_Click(Me, EventArgs.Empty)
+        ' The option lists come first: the armour handlers set them to index 0.
+        For Each box As ComboBox In New ComboBox() {ComboBox27, ComboBox28, ComboBox29, ComboBox30}
+            FillItems(box, "オプション", 40)
+        Next
+        For Each box As ComboBox In New ComboBox() {ComboBox16, ComboBox17, ComboBox18, ComboBox19}
+            FillItems(box, "武器", 11)
+        Next
+        FillItems(ComboBox20, "盾", 2)
+        FillItems(ComboBox21, "頭防具", 22)
+        FillItems(ComboBox22, "体防具", 38)
+        FillItems(ComboBox23, "小手", 22)
+        FillItems(ComboBox24, "足防具", 17)
+        FillItems(ComboBox25, "ネックレス", 19)
+        FillItems(ComboBox26, "リング", 21)
+    End Sub
+
+    ''' <summary>
+    ''' An equipment list: なし, then the word numbered from 1 to count.
+    ''' </summary>
+    Private Sub FillItems(ByVal box As ComboBox, ByVal word As String, ByVal count As Integer)
+        box.Items.Add("なし")
+        For i As Integer = 1 To count
+            box.Items.Add(word & i)
+        Next
     End Sub
 
 End Class
