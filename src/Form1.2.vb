@@ -187,14 +187,14 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        TextBox1.Text = "ベース術 " & ComboBox1.SelectedItem & " " & SpellSchool(Spellset(0)) & " Lv" & SkillLv1 & vbCrLf & _
-            "追加術１ " & ComboBox2.SelectedItem & " " & SpellSchool(Spellmix1(0)) & " Lv" & SkillLv2 & vbCrLf
+        TextBox1.Text = "ベース術 " & ComboBox1.Text & " " & SpellSchool(Spellset(0)) & " Lv" & SkillLv1 & vbCrLf & _
+            "追加術１ " & ComboBox2.Text & " " & SpellSchool(Spellmix1(0)) & " Lv" & SkillLv2 & vbCrLf
         If SelectMix = 1 Then
-            TextBox1.AppendText("追加術２ " & ComboBox3.SelectedItem & " " & SpellSchool(Spellmix2(0)) & " Lv" & SkillLv3 & vbCrLf)
+            TextBox1.AppendText("追加術２ " & ComboBox3.Text & " " & SpellSchool(Spellmix2(0)) & " Lv" & SkillLv3 & vbCrLf)
         End If
         If Spellwep = 1 Then
-            TextBox1.AppendText("術具 " & ComboBox4.SelectedItem & " Lv" & NumericUpDown5.Value & vbCrLf & _
-                "補強素材 " & ComboBox5.SelectedItem & " " & CustomPow & vbCrLf)
+            TextBox1.AppendText("術具 " & ComboBox4.Text & " Lv" & NumericUpDown5.Value & vbCrLf & _
+                "補強素材 " & ComboBox5.Text & " " & CustomPow & vbCrLf)
         End If
         TextBox1.AppendText("クラスLv " & NumericUpDown4.Value & vbCrLf)
         If CheckBox1.Checked Then TextBox1.AppendText("巨人の里利用" & vbCrLf)

@@ -226,7 +226,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyUp
         If e.KeyCode = Keys.Enter Then
-            Select Case TextBox2.Text
+            ' Trim drops the line break that Mono's multi-line box adds on Enter despite MaxLength.
+            Select Case TextBox2.Text.Trim
                 Case Is = "1"
                     BackLog()
                     Select Case Rank

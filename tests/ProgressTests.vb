@@ -69,7 +69,7 @@ Public Class ProgressTests
         Try
             EnterUp(form.TextBox2, "8")
             Assert.Contains("ランクポイント 40.5" & vbCrLf & "戦闘勝利回数 1", form.TextBox3.Text)
-            EnterUp(form.TextBox2, "0")
+            EnterUp(form.TextBox2, "0" & vbLf)
             Assert.Contains("ランクポイント 63" & vbCrLf & "戦闘勝利回数 2", form.TextBox3.Text)
             Assert.Equal("1 匹", form.TextBox5.Text)
             EnterUp(form.TextBox2, "x")
