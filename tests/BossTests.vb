@@ -8,36 +8,29 @@ Public Class BossTests
 
     <Fact>
     Sub ChoosingRegionAndBossShowsHP()
-        Dim form = Open(2)
-        Try
+        Using form = Open(2)
             form.ComboBox8.SelectedItem = "地域２"
             Assert.Equal(New Object() {"ボス１４", "ボス１５", "ボス１６", "ボス１７"}, form.ComboBox7.Items.Cast(Of Object)().ToArray())
             form.ComboBox7.SelectedItem = "ボス１５"
             form.NumericUpDown7.Value = 9
             form.NumericUpDown6.Value = 2
             Assert.Equal("14600", form.TextBox6.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub ModifierIsClampedAtMinus20AndPlus50()
-        Dim form = Boss("地域１", "ボス１")
-        Try
+        Using form = Boss("地域１", "ボス１")
             Assert.Equal("8000", form.TextBox6.Text)
             form.NumericUpDown7.Value = 10
             form.NumericUpDown6.Value = 3
             Assert.Equal("15000", form.TextBox6.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub DamageLowersHPUntilDefeated()
-        Dim form = Boss("地域３", "ボス１８")
-        Try
+        Using form = Boss("地域３", "ボス１８")
             EnterPress(form.TextBox7, "3000")
             EnterPress(form.TextBox7, "-1000")
             Assert.Equal("6000", form.TextBox6.Text)
@@ -47,15 +40,12 @@ Public Class BossTests
             form.Button27.PerformClick()
             Assert.Equal("8000", form.TextBox6.Text)
             Assert.Equal("", form.TextBox8.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub LinkPinsRankToProgressRank()
-        Dim form = Open(1)
-        Try
+        Using form = Open(1)
             form.ComboBox6.SelectedItem = "キャラ２"
             For i As Integer = 1 To 26
                 form.Button13.PerformClick()
@@ -72,15 +62,12 @@ Public Class BossTests
             Next
             Assert.Equal(3D, form.NumericUpDown7.Value)
             Assert.Equal("8000", form.TextBox6.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub FinalBossFirstFormIsExact()
-        Dim form = Boss("地域１０", "サルーイン")
-        Try
+        Using form = Boss("地域１０", "サルーイン")
             Assert.True(form.CheckBox4.Visible)
             Assert.Equal(8D, form.NumericUpDown7.Value)
             form.NumericUpDown6.Value = 2
@@ -93,17 +80,14 @@ Public Class BossTests
             EnterPress(form.TextBox7, "1")
             Assert.Equal("1" & vbCrLf, form.TextBox8.Text.Substring(form.TextBox8.Text.Length - 3))
             Assert.Single(form.TextBox8.Lines.Where(Function(l) l = "第２形態へ移行"))
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub DestinyStonesChangeFinalBossHP()
-        Dim form = Boss("地域１０", "サルーイン")
-        Dim stones = {form.CheckBox4, form.CheckBox5, form.CheckBox6, form.CheckBox7, form.CheckBox8,
-                      form.CheckBox9, form.CheckBox10, form.CheckBox11, form.CheckBox12, form.CheckBox13}
-        Try
+        Using form = Boss("地域１０", "サルーイン")
+            Dim stones = {form.CheckBox4, form.CheckBox5, form.CheckBox6, form.CheckBox7, form.CheckBox8,
+                          form.CheckBox9, form.CheckBox10, form.CheckBox11, form.CheckBox12, form.CheckBox13}
             For i As Integer = 0 To 4
                 stones(i).Checked = True
             Next
@@ -120,8 +104,6 @@ Public Class BossTests
             stones(9).Checked = True
             Assert.Equal("90000", form.TextBox6.Text)
             Assert.Equal("26100", form.TextBox13.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class

@@ -1,8 +1,7 @@
 Public Class EquipmentTests
     <Fact>
     Sub ChoosingPiecesUpdatesTotalsAndResistances()
-        Dim form = Open(6)
-        Try
+        Using form = Open(6)
             form.ComboBox21.SelectedItem = "頭防具6"
             form.ComboBox16.SelectedItem = "武器11"
             Assert.Equal("3", form.TextBox53.Text)
@@ -10,15 +9,12 @@ Public Class EquipmentTests
             Assert.Equal("13", form.TextBox54.Text)
             Assert.Equal("2", form.TextBox58.Text)
             Assert.Equal("気術" & vbCrLf & "暗闇" & vbCrLf, form.TextBox63.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub OptionAndItsLevelChangeTotals()
-        Dim form = Open(6)
-        Try
+        Using form = Open(6)
             form.ComboBox21.SelectedItem = "頭防具9"
             Assert.True(form.ComboBox27.Enabled)
             Assert.False(form.NumericUpDown10.Enabled)
@@ -29,41 +25,32 @@ Public Class EquipmentTests
             form.NumericUpDown10.Value = 1
             Assert.Equal("11", form.TextBox53.Text)
             Assert.Equal("6", form.TextBox57.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub ExtraPhysicalPointDependsOnOption()
-        Dim form = Open(6)
-        Try
+        Using form = Open(6)
             form.ComboBox21.SelectedItem = "頭防具9"
             Assert.Equal("7", form.TextBox53.Text)
             form.ComboBox27.SelectedItem = "オプション9"
             Assert.Equal("8", form.TextBox53.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub FixedOptionPieceLocksOptionAndAppliesIt()
-        Dim form = Open(6)
-        Try
+        Using form = Open(6)
             form.ComboBox21.SelectedItem = "頭防具8"
             Assert.False(form.ComboBox27.Enabled)
             Assert.Equal("3", form.TextBox53.Text)
             Assert.Equal("8", form.TextBox57.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub PieceNarrowsLevelRange()
-        Dim form = Open(6)
-        Try
+        Using form = Open(6)
             form.ComboBox22.SelectedItem = "体防具4"
             Assert.True(form.ComboBox28.Enabled)
             Assert.Equal(1D, form.NumericUpDown11.Maximum)
@@ -71,15 +58,12 @@ Public Class EquipmentTests
             form.ComboBox22.SelectedItem = "体防具6"
             Assert.Equal(2D, form.NumericUpDown11.Maximum)
             Assert.Equal(-2D, form.NumericUpDown11.Minimum)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub ResetReturnsEverythingToNone()
-        Dim form = Open(6)
-        Try
+        Using form = Open(6)
             form.ComboBox22.SelectedItem = "体防具7"
             form.ComboBox26.SelectedItem = "リング12"
             form.Button42.PerformClick()
@@ -88,8 +72,6 @@ Public Class EquipmentTests
             Assert.Equal("0", form.TextBox53.Text)
             Assert.Equal("0", form.TextBox55.Text)
             Assert.Equal("", form.TextBox63.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class

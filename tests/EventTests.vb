@@ -12,18 +12,14 @@ Public Class EventTests
 
     <Fact>
     Sub RegionListsItsOpenEvents()
-        Dim form = Region("地域９")
-        Try
+        Using form = Region("地域９")
             Assert.Equal(New Object() {"地域９イベント1", "地域９イベント2", "地域９イベント3"}, form.ListBox1.Items.Cast(Of Object)().ToArray())
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub SolvingAndUndoingAnEvent()
-        Dim form = Region("地域１")
-        Try
+        Using form = Region("地域１")
             Solve(form, "地域１イベント3")
             Assert.Equal("", form.ListBox1.Items(2))
             Assert.Equal(New Object() {"地域１イベント3"}, form.ListBox2.Items.Cast(Of Object)().ToArray())
@@ -33,15 +29,12 @@ Public Class EventTests
             Assert.Equal("地域１イベント3", form.ListBox1.Items(2))
             Assert.Empty(form.ListBox2.Items)
             Assert.Equal("0", form.TextBox48.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub BaruharuEventEnablesBaruharuCount()
-        Dim form = Region("地域４")
-        Try
+        Using form = Region("地域４")
             Solve(form, "地域４イベント1")
             Assert.True(form.Button32.Enabled)
             form.Button32.PerformClick()
@@ -51,15 +44,12 @@ Public Class EventTests
             form.Button33.PerformClick()
             Assert.False(form.Button32.Enabled)
             Assert.Equal("0", form.TextBox48.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub EstimateFromJewelsEntered()
-        Dim form = Region("地域１")
-        Try
+        Using form = Region("地域１")
             EnterPress(form.TextBox49, "150")
             Assert.Equal("52％", form.TextBox51.Text)
             Solve(form, "地域１イベント2")
@@ -71,15 +61,12 @@ Public Class EventTests
             Assert.Equal("100％以上", form.TextBox51.Text)
             EnterPress(form.TextBox49, "100")
             Assert.Equal("ありえん", form.TextBox51.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub NextRoundReopensEventsAndAllClearResets()
-        Dim form = Region("地域２")
-        Try
+        Using form = Region("地域２")
             Solve(form, "地域２イベント5")
             form.Button34.PerformClick()
             Assert.Equal("2周目", form.TextBox50.Text)
@@ -89,15 +76,12 @@ Public Class EventTests
             form.Button35.PerformClick()
             Assert.Equal("1周目", form.TextBox50.Text)
             Assert.Equal("0", form.TextBox48.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub SaveThenLoadRestoresSolvedEvent()
-        Dim form = Region("地域３")
-        Try
+        Using form = Region("地域３")
             Solve(form, "地域３イベント4")
             form.Button34.PerformClick()
             Solve(form, "地域３イベント7")
@@ -108,8 +92,6 @@ Public Class EventTests
             Assert.Equal("", form.ListBox1.Items(6))
             Assert.Equal("2", form.TextBox48.Text)
             Assert.Equal("2周目", form.TextBox50.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class

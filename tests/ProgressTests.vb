@@ -13,21 +13,17 @@ Public Class ProgressTests
 
     <Fact>
     Sub ChoosingHeroStartsRun()
-        Dim form = Hero("キャラ４")
-        Try
+        Using form = Hero("キャラ４")
             Assert.Equal("進行度 9.76 ％" & vbCrLf & "ランク 1" & vbCrLf & "ランクポイント 175" & vbCrLf, form.TextBox3.Text)
             Assert.NotNull(form.PictureBox1.Image)
             Assert.True(form.Button2.Enabled)
             Assert.True(form.TextBox2.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub WonBattleAddsPointsByCurrentRank()
-        Dim form = Hero("キャラ２")
-        Try
+        Using form = Hero("キャラ２")
             form.Button2.PerformClick()
             Assert.Contains("ランクポイント 9" & vbCrLf & "戦闘勝利回数 1", form.TextBox3.Text)
             Click(form.Button13, 25)
@@ -36,15 +32,12 @@ Public Class ProgressTests
             form.Button10.PerformClick()
             Assert.Contains("ランクポイント 281.5", form.TextBox3.Text)
             Assert.Equal("1 匹", form.TextBox5.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub RankThresholdsAt256And2304()
-        Dim form = Hero("キャラ４")
-        Try
+        Using form = Hero("キャラ４")
             Click(form.Button13, 8)
             Assert.Contains("ランク 1" & vbCrLf & "ランクポイント 255", form.TextBox3.Text)
             form.Button15.PerformClick()
@@ -58,15 +51,12 @@ Public Class ProgressTests
             Assert.EndsWith("Lv5地図チャンス" & vbCrLf, form.TextBox3.Text)
             form.Button17.PerformClick()
             Assert.StartsWith("わかりません", form.TextBox3.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub DirectEntryMirrorsButtons()
-        Dim form = Hero("キャラ２")
-        Try
+        Using form = Hero("キャラ２")
             EnterUp(form.TextBox2, "8")
             Assert.Contains("ランクポイント 40.5" & vbCrLf & "戦闘勝利回数 1", form.TextBox3.Text)
             EnterUp(form.TextBox2, "0" & vbLf)
@@ -75,15 +65,12 @@ Public Class ProgressTests
             EnterUp(form.TextBox2, "x")
             Assert.Contains("ランクポイント 63" & vbCrLf & "戦闘勝利回数 2", form.TextBox3.Text)
             Assert.Equal("", form.TextBox2.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub UndoAfterTwoBattlesRestoresStateBeforeLastAndRedoReturns()
-        Dim form = Hero("キャラ１")
-        Try
+        Using form = Hero("キャラ１")
             form.Button2.PerformClick()
             form.Button3.PerformClick()
             form.Button19.PerformClick()
@@ -97,15 +84,12 @@ Public Class ProgressTests
             form.Button20.PerformClick()
             Assert.Contains("ランクポイント 47.5" & vbCrLf & "戦闘勝利回数 2", form.TextBox3.Text)
             Assert.False(form.Button20.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub QuickSaveAndLoad()
-        Dim form = Hero("キャラ３")
-        Try
+        Using form = Hero("キャラ３")
             form.Button4.PerformClick()
             form.Button12.PerformClick()
             form.Button4.PerformClick()
@@ -114,15 +98,12 @@ Public Class ProgressTests
             Assert.Equal("キャラ３", form.ComboBox6.SelectedItem)
             Assert.Contains("ランクポイント 118" & vbCrLf & "戦闘勝利回数 1", form.TextBox3.Text)
             Assert.False(form.Button19.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub DataSaveAndLoadThroughSettings()
-        Dim form = Hero("キャラ６")
-        Try
+        Using form = Hero("キャラ６")
             form.Button5.PerformClick()
             form.Button10.PerformClick()
             form.Button25.PerformClick()
@@ -131,21 +112,16 @@ Public Class ProgressTests
             Assert.Equal("キャラ６", form.ComboBox6.SelectedItem)
             Assert.Contains("ランクポイント 195" & vbCrLf & "戦闘勝利回数 2", form.TextBox3.Text)
             Assert.Equal("1 匹", form.TextBox5.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub EnemyListByFamily()
-        Dim form = Open(1)
-        Try
+        Using form = Open(1)
             form.RadioButton4.Checked = True
             Assert.StartsWith("ピットヴァイパー　R1", form.TextBox4.Text)
             form.RadioButton14.Checked = True
             Assert.EndsWith("サルーイン　R8", form.TextBox4.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class

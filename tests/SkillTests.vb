@@ -15,21 +15,17 @@ Public Class SkillTests
 
     <Fact>
     Sub InitialClassSetsStartingSkillsAndAptitudes()
-        Dim form = Member("クラス1")
-        Try
+        Using form = Member("クラス1")
             Assert.Equal("10000100000000000100000000000000", Levels(form))
             Assert.Equal(Drawing.Color.FromArgb(255, 192, 255), form.TextBox41.BackColor)
             Assert.Equal(Drawing.Color.FromArgb(255, 255, 255), form.TextBox16.BackColor)
             Assert.True(form.ComboBox12.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub ClassTrainingRaisesSkillsWithDiscount()
-        Dim form = Member("クラス1")
-        Try
+        Using form = Member("クラス1")
             form.ComboBox12.SelectedItem = "クラス1"
             Assert.Equal(2D, form.NumericUpDown8.Minimum)
             form.NumericUpDown8.Value = 3
@@ -37,15 +33,12 @@ Public Class SkillTests
             Assert.Equal("30000300000000000300000000000000", Levels(form))
             Assert.Equal("メンバー1 クラス1Lv 3" & vbCrLf & "使用ジュエル 381　累計ジュエル 381" & vbCrLf, form.TextBox14.Text)
             Assert.Equal(4D, form.NumericUpDown8.Minimum)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub SingleSkillTrainingPricesLevel4ByAptitude()
-        Dim form = Member("クラス1")
-        Try
+        Using form = Member("クラス1")
             form.ComboBox13.SelectedIndex = 26
             form.NumericUpDown9.Value = 4
             form.Button29.PerformClick()
@@ -55,15 +48,12 @@ Public Class SkillTests
             form.Button29.PerformClick()
             Assert.EndsWith("メンバー1 小型剣Lv 4" & vbCrLf & "使用ジュエル 910　累計ジュエル 1445" & vbCrLf, form.TextBox14.Text)
             Assert.Equal("14000100000000000100000000400000", Levels(form))
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub ClassTrainingFloorFollowsTheTrainedSkills()
-        Dim form = Member("クラス17")
-        Try
+        Using form = Member("クラス17")
             form.ComboBox12.SelectedItem = "クラス17"
             Assert.Equal(2D, form.NumericUpDown8.Minimum)
             form.NumericUpDown8.Value = 5
@@ -72,15 +62,12 @@ Public Class SkillTests
             form.ComboBox12.SelectedItem = "クラス1"
             form.ComboBox12.SelectedItem = "クラス17"
             Assert.False(form.Button28.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub SwitchingMemberKeepsEachOnesTraining()
-        Dim form = Member("クラス5")
-        Try
+        Using form = Member("クラス5")
             form.ComboBox13.SelectedIndex = 0
             form.Button29.PerformClick()
             Dim first = Levels(form)
@@ -90,15 +77,12 @@ Public Class SkillTests
             form.ComboBox14.SelectedItem = "メンバー1"
             Assert.Equal(first, Levels(form))
             Assert.False(form.ComboBox11.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub AllClearReturnsToStart()
-        Dim form = Member("クラス2")
-        Try
+        Using form = Member("クラス2")
             form.ComboBox13.SelectedIndex = 3
             form.Button29.PerformClick()
             form.Button30.PerformClick()
@@ -107,8 +91,6 @@ Public Class SkillTests
             Assert.Equal("メンバー1", form.ComboBox14.SelectedItem)
             Assert.False(form.ComboBox12.Enabled)
             Assert.True(form.ComboBox11.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class

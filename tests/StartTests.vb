@@ -1,15 +1,12 @@
 Public Class StartTests
     <Fact>
     Sub MainFormOpensWithItsTabsAndLists()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             Assert.Equal(7, form.TabControl1.TabPages.Count)
             Assert.Equal(48, form.ComboBox1.Items.Count)
             Assert.Equal("ヘルファイア", form.ComboBox1.Items(0))
             Assert.Equal(8, form.ComboBox6.Items.Count)
             Assert.Equal(10, form.ComboBox8.Items.Count)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class

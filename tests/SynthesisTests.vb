@@ -1,8 +1,7 @@
 Public Class SynthesisTests
     <Fact>
     Sub ThreeSpellSynthesisWithToolAndMaterialIsReported()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             form.ComboBox1.SelectedItem = "ヘルファイア"
             form.NumericUpDown1.Value = 3
             form.ComboBox2.SelectedItem = "癒しの水"
@@ -21,15 +20,12 @@ Public Class SynthesisTests
                          "補強素材 青銅 1" & vbCrLf &
                          "クラスLv 4" & vbCrLf &
                          "巨人の里利用" & vbCrLf, form.TextBox1.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub TwoSpellSynthesisHasNoThirdLine()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             form.RadioButton2.Checked = True
             form.ComboBox1.SelectedItem = "防御法"
             form.ComboBox2.SelectedItem = "ロッククラッシュ"
@@ -37,28 +33,22 @@ Public Class SynthesisTests
             Assert.Equal("ベース術 防御法 気術 Lv0" & vbCrLf &
                          "追加術１ ロッククラッシュ 土術 Lv0" & vbCrLf &
                          "クラスLv 2" & vbCrLf, form.TextBox1.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub UnchosenSpellAsksForIt()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             form.ComboBox1.SelectedItem = "吹雪"
             form.ComboBox2.SelectedItem = "クラック"
             form.Button1.PerformClick()
             Assert.Equal("追加術２を選択", form.TextBox1.Text)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub SpellBlockSetsLevelMinimumByClass()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             form.ComboBox1.SelectedItem = "浄化の水"
             form.ComboBox2.SelectedItem = "吹雪"
             Assert.Equal(2D, form.NumericUpDown1.Minimum)
@@ -68,30 +58,24 @@ Public Class SynthesisTests
             form.ComboBox2.SelectedItem = "弓力倍増"
             Assert.Equal(2D, form.NumericUpDown1.Minimum)
             Assert.Equal(2D, form.NumericUpDown2.Minimum)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub SpellBlockFillsOrDisablesToolList()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             form.ComboBox1.SelectedItem = "エナジーボルト"
             Assert.True(form.ComboBox4.Enabled)
             Assert.Equal(New Object() {"未使用", "メイジスタッフ", "ブリムスラーブス", "竜槍ケレンドロウズ"},
                          form.ComboBox4.Items.Cast(Of Object)().ToArray())
             form.ComboBox1.SelectedItem = "サンライトアロー"
             Assert.False(form.ComboBox4.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Sub ToolGroupEnablesOrLocksMaterial()
-        Dim form = Open(0)
-        Try
+        Using form = Open(0)
             form.ComboBox1.SelectedItem = "ロッククラッシュ"
             form.ComboBox4.SelectedItem = "大地の剣"
             Assert.False(form.ComboBox5.Enabled)
@@ -101,8 +85,6 @@ Public Class SynthesisTests
             form.ComboBox1.SelectedItem = "幻体戦士術"
             form.ComboBox4.SelectedItem = "オウルの杖"
             Assert.True(form.ComboBox5.Enabled)
-        Finally
-            form.Close()
-        End Try
+        End Using
     End Sub
 End Class
