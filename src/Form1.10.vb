@@ -34,7 +34,7 @@ Partial Public Class Form1
                 TextBox11.Text = Waza07(11) & " 34" & vbCrLf & Waza07(14) & " 25"
             Case Waza07(2) 'ちから
                 TextBox10.Text = Waza07(0) & " 21" & vbCrLf & Waza07(15) & " 19"
-                TextBox11.Text = Waza07(1) & " 28" & vbCrLf & Waza07(3) & " 18" & vbCrLf & Waza07(6) & " 55" & vbCrLf & Waza07(7) & " 58" & vbCrLf & Waza07(8) & " 18" & vbCrLf & Waza07(15) & " 27" & vbCrLf & Waza07(16) & " 35" & vbCrLf & Waza07(19) & " 56"
+                TextBox11.Text = Waza07(1) & " 28" & vbCrLf & Waza07(3) & " 29" & vbCrLf & Waza07(6) & " 55" & vbCrLf & Waza07(7) & " 58" & vbCrLf & Waza07(8) & " 18" & vbCrLf & Waza07(15) & " 27" & vbCrLf & Waza07(16) & " 35" & vbCrLf & Waza07(19) & " 56"
             Case Waza07(3) '守り
                 TextBox10.Text = Waza07(0) & " 35" & vbCrLf & Waza07(2) & " 29" & vbCrLf & Waza07(11) & " 29" & vbCrLf & Waza07(15) & " 32" & vbCrLf & Waza07(19) & " 32"
                 TextBox11.Text = Waza07(1) & " 28" & vbCrLf & Waza07(11) & " 34" & vbCrLf & Waza07(15) & " 27" & vbCrLf & Waza07(16) & " 35" & vbCrLf & Waza07(19) & " 56"
@@ -53,7 +53,7 @@ Partial Public Class Form1
                 ' the previous pick put there.
                 TextBox11.Text = ""
             Case Waza07(7) 'カゲ
-                TextBox10.Text = Waza07(0) & " 58" & vbCrLf & Waza07(2) & " 58" & vbCrLf & Waza07(14) & " 63" & vbCrLf & Waza07(16) & " 63" & vbCrLf & Waza07(17) & " 63" & vbCrLf & Waza07(18) & " 53"
+                TextBox10.Text = Waza07(0) & " 63" & vbCrLf & Waza07(2) & " 58" & vbCrLf & Waza07(14) & " 63" & vbCrLf & Waza07(16) & " 63" & vbCrLf & Waza07(17) & " 63" & vbCrLf & Waza07(18) & " 53"
                 TextBox11.Text = Waza07(6) & " 60" & vbCrLf & Waza07(18) & " 51" & vbCrLf & Waza07(19) & " 61"
             Case Waza07(8) '魔
                 TextBox10.Text = Waza07(0) & " 15" & vbCrLf & Waza07(2) & " 18" & vbCrLf & Waza07(10) & " 18"
@@ -81,7 +81,7 @@ Partial Public Class Form1
                 TextBox11.Text = Waza07(1) & " 28" & vbCrLf & Waza07(2) & " 19" & vbCrLf & Waza07(3) & " 32" & vbCrLf & Waza07(11) & " 34" & vbCrLf & Waza07(16) & " 35" & vbCrLf & Waza07(17) & " 46"
             Case Waza07(16) 'はんどう
                 TextBox10.Text = Waza07(0) & " 38" & vbCrLf & Waza07(2) & " 35" & vbCrLf & Waza07(3) & " 35" & vbCrLf & Waza07(14) & " 32" & vbCrLf & Waza07(15) & " 35" & vbCrLf & Waza07(17) & " 35" & vbCrLf & Waza07(19) & " 35"
-                TextBox11.Text = Waza07(1) & " 28" & vbCrLf & Waza07(5) & " 41" & vbCrLf & Waza07(7) & " 63" & vbCrLf & Waza07(12) & " 47" & vbCrLf & Waza07(13) & " 59" & vbCrLf & Waza07(15) & " 27" & vbCrLf & Waza07(17) & " 46" & vbCrLf & Waza07(18) & " 52"
+                TextBox11.Text = Waza07(1) & " 28" & vbCrLf & Waza07(5) & " 41" & vbCrLf & Waza07(7) & " 63" & vbCrLf & Waza07(12) & " 47" & vbCrLf & Waza07(13) & " 59" & vbCrLf & Waza07(15) & " 27" & vbCrLf & Waza07(17) & " 46" & vbCrLf & Waza07(18) & " 48"
             Case Waza07(17) '瞬撃
                 TextBox10.Text = Waza07(0) & " 50" & vbCrLf & Waza07(14) & " 46" & vbCrLf & Waza07(15) & " 46" & vbCrLf & Waza07(16) & " 46" & vbCrLf & Waza07(18) & " 42"
                 TextBox11.Text = Waza07(5) & " 41" & vbCrLf & Waza07(7) & " 63" & vbCrLf & Waza07(13) & " 59" & vbCrLf & Waza07(16) & " 35" & vbCrLf & Waza07(18) & " 48"

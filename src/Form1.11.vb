@@ -39,7 +39,7 @@ Partial Public Class Form1
                 TextBox10.Text = Waza08(0) & " 42" & vbCrLf & Waza08(3) & " 42" & vbCrLf & Waza08(10) & " 42" & vbCrLf & Waza08(12) & " 42"
                 TextBox11.Text = Waza08(3) & " 47" & vbCrLf & Waza08(8) & " 18" & vbCrLf & Waza08(10) & " 22" & vbCrLf & Waza08(16) & " 25"
             Case Waza08(5)
-                TextBox10.Text = Waza08(0) & " 45" & vbCrLf & Waza08(6) & " 41" & vbCrLf & Waza08(16) & " 41" & vbCrLf & Waza08(17) & " 41"
+                TextBox10.Text = Waza08(0) & " 45" & vbCrLf & Waza08(6) & " 41" & vbCrLf & Waza08(16) & " 41" & vbCrLf & Waza08(17) & " 41" & vbCrLf & Waza08(18) & " 41"
                 TextBox11.Text = Waza08(13) & " 49"
             Case Waza08(6)
                 ' One technique can need different levels from different sources, such as 54 from
@@ -59,7 +59,7 @@ Partial Public Class Form1
                 TextBox10.Text = Waza08(0) & " 25" & vbCrLf & Waza08(4) & " 22" & vbCrLf & Waza08(8) & " 22"
                 TextBox11.Text = Waza08(4) & " 42" & vbCrLf & Waza08(8) & " 18" & vbCrLf & Waza08(11) & " 34"
             Case Waza08(11)
-                TextBox10.Text = Waza08(0) & " 37" & vbCrLf & Waza08(1) & " 34" & vbCrLf & Waza08(6) & " 34" & vbCrLf & Waza08(10) & " 34"
+                TextBox10.Text = Waza08(0) & " 37" & vbCrLf & Waza08(1) & " 34" & vbCrLf & Waza08(6) & " 34" & vbCrLf & Waza08(10) & " 34" & vbCrLf & Waza08(15) & " 34"
                 TextBox11.Text = Waza08(1) & " 28" & vbCrLf & Waza08(13) & " 59"
             Case Waza08(12)
                 TextBox10.Text = Waza08(0) & " 52" & vbCrLf & Waza08(3) & " 47" & vbCrLf & Waza08(6) & " 51" & vbCrLf & Waza08(9) & " 47" & vbCrLf & Waza08(15) & " 47" & vbCrLf & Waza08(17) & " 47"

@@ -86,6 +86,7 @@ Partial Public Class Form1
             Case Waza09(5)
                 TextBox10.Text = Waza09(0) & " 33" & vbNewLine &
                                  Waza09(1) & " 28" & vbNewLine &
+                                 Waza09(8) & " 29" & vbNewLine &
                                  Waza09(13) & " 25" & vbNewLine &
                                  Waza09(14) & " 38" & vbNewLine &
                                  Waza09(16) & " 25"
@@ -172,7 +173,7 @@ Partial Public Class Form1
                                  Waza09(15) & " 33"
                 TextBox11.Text = Waza09(3) & " 33" & vbNewLine &
                                  Waza09(5) & " 25" & vbNewLine &
-                                 Waza09(7) & " 58" & vbNewLine &
+                                 Waza09(7) & " 59" & vbNewLine &
                                  Waza09(8) & " 31" & vbNewLine &
                                  Waza09(10) & " 45" & vbNewLine &
                                  Waza09(14) & " 49" & vbNewLine &
@@ -188,13 +189,14 @@ Partial Public Class Form1
                                  Waza09(13) & " 49" & vbNewLine &
                                  Waza09(16) & " 40"
                 TextBox11.Text = Waza09(5) & " 38" & vbNewLine &
-                                 Waza09(7) & " 59" & vbNewLine &
+                                 Waza09(7) & " 63" & vbNewLine &
                                  Waza09(13) & " 33" & vbNewLine &
                                  Waza09(16) & " 48"
             Case Waza09(15)
                 TextBox10.Text = Waza09(0) & " 51" & vbNewLine &
                                  Waza09(1) & " 42" & vbNewLine &
                                  Waza09(5) & " 46" & vbNewLine &
+                                 Waza09(8) & " 50" & vbNewLine &
                                  Waza09(12) & " 46" & vbNewLine &
                                  Waza09(13) & " 46" & vbNewLine &
                                  Waza09(16) & " 42"

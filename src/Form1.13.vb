@@ -40,7 +40,7 @@ Partial Public Class Form1
                 Waza10(8) + " 22" + vbCrLf +
                 Waza10(10) + " 51" + vbCrLf +
                 Waza10(11) + " 69" + vbCrLf +
-                Waza10(12) + " 28" + vbCrLf +
+                Waza10(12) + " 26" + vbCrLf +
                 Waza10(13) + " 31" + vbCrLf +
                 Waza10(15) + " 39" + vbCrLf +
                 Waza10(17) + " 70" + vbCrLf +
@@ -137,7 +137,8 @@ Partial Public Class Form1
                 Waza10(2) + " 51" + vbCrLf +
                 Waza10(7) + " 47" + vbCrLf +
                 Waza10(16) + " 47"
-                TextBox11.Text = Waza10(4) + " 46" + vbCrLf +
+                TextBox11.Text = Waza10(3) + " 42" + vbCrLf +
+                Waza10(4) + " 46" + vbCrLf +
                 Waza10(11) + " 69" + vbCrLf +
                 Waza10(18) + " 59"
             Case Waza10(11)
@@ -155,6 +156,7 @@ Partial Public Class Form1
                 Waza10(3) + " 26" + vbCrLf +
                 Waza10(6) + " 26" + vbCrLf +
                 Waza10(7) + " 24" + vbCrLf +
+                Waza10(8) + " 24" + vbCrLf +
                 Waza10(16) + " 26"
                 TextBox11.Text = Waza10(1) + " 33" + vbCrLf +
                 Waza10(2) + " 36" + vbCrLf +
@@ -266,8 +268,10 @@ Partial Public Class Form1
             Case Waza11(5)
                 TextBox10.Text = Waza11(2) + " 41" + vbCrLf +
                 Waza11(3) + " 41" + vbCrLf +
+                Waza11(17) + " 41" + vbCrLf +
                 Waza11(18) + " 41"
-                TextBox11.Text = Waza11(2) + " 27"
+                TextBox11.Text = Waza11(2) + " 27" + vbCrLf +
+                Waza11(3) + " 36"
             Case Waza11(6)
                 TextBox10.Text = Waza11(0) + " 66" + vbCrLf +
                 Waza11(4) + " 58" + vbCrLf +

@@ -62,7 +62,7 @@ Partial Public Class Form1
 
             Case Waza12(8)
                 TextBox10.Text = Waza12(2) + " 26" + vbCrLf + Waza12(4) + " 26" + vbCrLf + Waza12(6) + " 26" + vbCrLf + Waza12(9) + " 26"
-                TextBox11.Text = Waza12(4) + " 37"
+                TextBox11.Text = Waza12(2) + " 31" + vbCrLf + Waza12(4) + " 37"
 
             Case Waza12(9)
                 TextBox10.Text = Waza12(0) + " 23"
@@ -102,7 +102,7 @@ Partial Public Class Form1
 
             Case Waza12(18)
                 TextBox10.Text = Waza12(0) + " 46" + vbCrLf + Waza12(1) + " 46" + vbCrLf + Waza12(2) + " 42" + vbCrLf + Waza12(3) + " 42" + vbCrLf + Waza12(4) + " 42" + vbCrLf + Waza12(6) + " 42" + vbCrLf + Waza12(9) + " 42" + vbCrLf + Waza12(10) + " 42" + vbCrLf + Waza12(13) + " 42" + vbCrLf + Waza12(15) + " 42" + vbCrLf + Waza12(16) + " 42"
-                TextBox11.Text = Waza12(2) + " 31" + vbCrLf + Waza12(6) + " 31" + vbCrLf + Waza12(7) + " 50" + vbCrLf + Waza12(10) + " 34" + vbCrLf + Waza12(13) + " 44" + vbCrLf + Waza12(17) + " 45" + vbCrLf + Waza12(19) + " 58"
+                TextBox11.Text = Waza12(2) + " 31" + vbCrLf + Waza12(6) + " 40" + vbCrLf + Waza12(7) + " 50" + vbCrLf + Waza12(10) + " 34" + vbCrLf + Waza12(13) + " 44" + vbCrLf + Waza12(17) + " 45" + vbCrLf + Waza12(19) + " 58"
 
             Case Waza12(19)
                 TextBox10.Text = Waza12(0) + " 63" + vbCrLf + Waza12(6) + " 58" + vbCrLf + Waza12(10) + " 58" + vbCrLf + Waza12(13) + " 58" + vbCrLf + Waza12(15) + " 58" + vbCrLf + Waza12(18) + " 58"

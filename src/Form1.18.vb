@@ -225,6 +225,8 @@ Partial Public Class Form1
         If LearnSkill(ComboBox13.SelectedIndex) = 5 Then
             Button29.Enabled = False
             EnabledCheck(5) = False
+            NumericUpDown9.Enabled = False
+            EnabledCheck(3) = False
             'してはいけないことをしました
         Else 'してはいけないことはしていません
             ' The spinner starts one level above the skill's current level, so a level already

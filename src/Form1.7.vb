@@ -57,7 +57,7 @@ Partial Public Class Form1
                                & Waza02(18) & " 49" & vbCrLf _
                                & Waza02(19) & " 51"
             ' Example: selecting Waza02(1) gives TextBox10 one line, the name at position 0
-            ' followed by 24. TextBox11 gets six lines, the first being the name at position 4
+            ' followed by 24. TextBox11 gets seven lines, the first being the name at position 4
             ' followed by 23.
             Case Waza02(1)
                 TextBox10.Text = Waza02(0) & " 24"
@@ -66,7 +66,8 @@ Partial Public Class Form1
                                & Waza02(10) & " 47" & vbCrLf _
                                & Waza02(13) & " 52" & vbCrLf _
                                & Waza02(14) & " 23" & vbCrLf _
-                               & Waza02(15) & " 30"
+                               & Waza02(15) & " 30" & vbCrLf _
+                               & Waza02(18) & " 49"
             Case Waza02(2)
                 TextBox10.Text = Waza02(0) & " 28" & vbCrLf _
                                & Waza02(7) & " 26" & vbCrLf _
@@ -261,6 +262,7 @@ Partial Public Class Form1
                                & Waza03(11) & " 17" & vbCrLf _
                                & Waza03(12) & " 71" & vbCrLf _
                                & Waza03(15) & " 27" & vbCrLf _
+                               & Waza03(16) & " 35" & vbCrLf _
                                & Waza03(19) & " 56"
             Case Waza03(3)
                 TextBox10.Text = Waza03(0) & " 35" & vbCrLf _
@@ -284,6 +286,7 @@ Partial Public Class Form1
             Case Waza03(5)
                 TextBox10.Text = Waza03(0) & " 41" & vbCrLf _
                                & Waza03(14) & " 41" & vbCrLf _
+                               & Waza03(16) & " 41" & vbCrLf _
                                & Waza03(18) & " 41"
                 TextBox11.Text = Waza03(13) & " 49"
             Case Waza03(6)
@@ -390,7 +393,7 @@ Partial Public Class Form1
                                & Waza03(14) & " 50" & vbCrLf _
                                & Waza03(15) & " 41" & vbCrLf _
                                & Waza03(16) & " 45"
-                TextBox11.Text = Waza03(7) & " 59"
+                TextBox11.Text = Waza03(7) & " 63"
             Case Waza03(18)
                 TextBox10.Text = Waza03(0) & " 51" & vbCrLf _
                                & Waza03(14) & " 46" & vbCrLf _

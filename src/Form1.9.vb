@@ -47,13 +47,13 @@ Partial Public Class Form1
                 TextBox11.Text = Waza06(1) & " 19" & vbCrLf & Waza06(4) & " 44" & vbCrLf & Waza06(7) & " 66" & vbCrLf & Waza06(8) & " 21" & vbCrLf & Waza06(9) & " 22" & vbCrLf & Waza06(11) & " 30" & vbCrLf & Waza06(14) & " 26"
             Case Waza06(6)
                 TextBox10.Text = Waza06(0) & " 45" & vbCrLf & Waza06(3) & " 41" & vbCrLf & Waza06(14) & " 45" & vbCrLf & Waza06(18) & " 41" & vbCrLf & Waza06(19) & " 41"
-                TextBox11.Text = Waza06(3) & " 36" & vbCrLf & Waza06(4) & " 36" & vbCrLf & Waza06(10) & " 36"
+                TextBox11.Text = Waza06(3) & " 36" & vbCrLf & Waza06(4) & " 44" & vbCrLf & Waza06(10) & " 36"
             Case Waza06(7)
                 TextBox10.Text = Waza06(0) & " 66" & vbCrLf & Waza06(3) & " 60" & vbCrLf & Waza06(5) & " 66" & vbCrLf & Waza06(9) & " 66"
                 TextBox11.Text = ""
             Case Waza06(8)
                 TextBox10.Text = Waza06(0) & " 24" & vbCrLf & Waza06(5) & " 21"
-                TextBox11.Text = Waza06(4) & " 44" & vbCrLf & Waza06(14) & " 26" & vbCrLf & Waza06(17) & " 45"
+                TextBox11.Text = Waza06(4) & " 44" & vbCrLf & Waza06(14) & " 26" & vbCrLf & Waza06(17) & " 45" & vbCrLf & Waza06(18) & " 46"
             Case Waza06(9)
                 TextBox10.Text = Waza06(0) & " 22" & vbCrLf & Waza06(3) & " 22" & vbCrLf & Waza06(5) & " 22" & vbCrLf & Waza06(14) & " 22"
                 TextBox11.Text = Waza06(2) & " 33" & vbCrLf & Waza06(3) & " 36" & vbCrLf & Waza06(4) & " 40" & vbCrLf & Waza06(5) & " 42" & vbCrLf & Waza06(7) & " 66" & vbCrLf & Waza06(12) & " 69" & vbCrLf & Waza06(13) & " 66" & vbCrLf & Waza06(14) & " 24" & vbCrLf & Waza06(15) & " 35"
@@ -70,7 +70,7 @@ Partial Public Class Form1
                 TextBox10.Text = Waza06(0) & " 66" & vbCrLf & Waza06(1) & " 60" & vbCrLf & Waza06(9) & " 66" & vbCrLf & Waza06(11) & " 54" & vbCrLf & Waza06(14) & " 66"
                 TextBox11.Text = ""
             Case Waza06(14)
-                TextBox10.Text = Waza06(0) & " 26" & vbCrLf & Waza06(1) & " 28" & vbCrLf & Waza06(2) & " 26" & vbCrLf & Waza06(3) & " 28" & vbCrLf & Waza06(5) & " 26" & vbCrLf & Waza06(8) & " 26" & vbCrLf & Waza06(9) & " 24" & vbCrLf & Waza06(16) & " 24" & vbCrLf & Waza06(19) & " 28"
+                TextBox10.Text = Waza06(0) & " 28" & vbCrLf & Waza06(1) & " 28" & vbCrLf & Waza06(2) & " 26" & vbCrLf & Waza06(3) & " 28" & vbCrLf & Waza06(5) & " 26" & vbCrLf & Waza06(8) & " 26" & vbCrLf & Waza06(9) & " 24" & vbCrLf & Waza06(16) & " 24" & vbCrLf & Waza06(19) & " 26"
                 TextBox11.Text = Waza06(2) & " 33" & vbCrLf & Waza06(3) & " 36" & vbCrLf & Waza06(4) & " 48" & vbCrLf & Waza06(6) & " 45" & vbCrLf & Waza06(9) & " 22" & vbCrLf & Waza06(11) & " 33" & vbCrLf & Waza06(13) & " 66" & vbCrLf & Waza06(15) & " 35" & vbCrLf & Waza06(16) & " 32" & vbCrLf & Waza06(19) & " 48"
             Case Waza06(15)
                 TextBox10.Text = Waza06(0) & " 39" & vbCrLf & Waza06(3) & " 35" & vbCrLf & Waza06(9) & " 35" & vbCrLf & Waza06(14) & " 35" & vbCrLf & Waza06(18) & " 38"
@@ -82,7 +82,7 @@ Partial Public Class Form1
                 TextBox10.Text = Waza06(0) & " 50" & vbCrLf & Waza06(2) & " 45" & vbCrLf & Waza06(8) & " 45" & vbCrLf & Waza06(16) & " 49" & vbCrLf & Waza06(19) & " 40"
                 TextBox11.Text = Waza06(4) & " 48" & vbCrLf & Waza06(16) & " 33" & vbCrLf & Waza06(19) & " 48"
             Case Waza06(18)
-                TextBox10.Text = Waza06(0) & " 51" & vbCrLf & Waza06(3) & " 46" & vbCrLf & Waza06(8) & " 46" & vbCrLf & Waza06(16) & " 46"
+                TextBox10.Text = Waza06(0) & " 51" & vbCrLf & Waza06(3) & " 46" & vbCrLf & Waza06(8) & " 46" & vbCrLf & Waza06(16) & " 46" & vbCrLf & Waza06(19) & " 42"
                 TextBox11.Text = Waza06(6) & " 41" & vbCrLf & Waza06(15) & " 38" & vbCrLf & Waza06(16) & " 33" & vbCrLf & Waza06(19) & " 48"
             Case Waza06(19)
                 TextBox10.Text = Waza06(0) & " 52" & vbCrLf & Waza06(3) & " 52" & vbCrLf & Waza06(14) & " 48" & vbCrLf & Waza06(16) & " 42" & vbCrLf & Waza06(17) & " 48" & vbCrLf & Waza06(18) & " 48"

@@ -6,7 +6,7 @@ Public Class DerivationTests
             Assert.Equal(20, form.ComboBox10.Items.Count)
             form.ComboBox10.SelectedIndex = 8
             Assert.Equal("棍棒技1 24" & vbCrLf & "棍棒技6 21", form.TextBox10.Text)
-            Assert.Equal("棍棒技5 44" & vbCrLf & "棍棒技15 26" & vbCrLf & "棍棒技18 45", form.TextBox11.Text)
+            Assert.Equal("棍棒技5 44" & vbCrLf & "棍棒技15 26" & vbCrLf & "棍棒技18 45" & vbCrLf & "棍棒技19 46", form.TextBox11.Text)
         End Using
     End Sub
 
@@ -24,20 +24,30 @@ Public Class DerivationTests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("長剣", 16, 7, " 21")>
-    <InlineData("大型剣", 15, 2, " 19")>
-    <InlineData("刀", 6, 11, " 34")>
-    <InlineData("杖", 14, 16, " 32")>
-    Sub LinkReadFromBothSidesAgrees(ByVal weapon As String, ByVal source As Integer, ByVal target As Integer, ByVal level As String)
+    ''' <summary>
+    ''' Every link is written under both its ends, so it must read the same from the source and from
+    ''' the target, for every weapon type.
+    ''' </summary>
+    <Fact>
+    Sub EveryLinkReadsTheSameFromBothSides()
         Using form = Open(3)
-            form.ComboBox9.SelectedItem = weapon
-            Dim sourceName = form.ComboBox10.Items(source)
-            Dim targetName = form.ComboBox10.Items(target)
-            form.ComboBox10.SelectedIndex = source
-            Assert.Contains(targetName & level, form.TextBox11.Lines)
-            form.ComboBox10.SelectedIndex = target
-            Assert.Contains(sourceName & level, form.TextBox10.Lines)
+            Dim fromSource As New List(Of String), fromTarget As New List(Of String)
+            For Each weapon In form.ComboBox9.Items
+                form.ComboBox9.SelectedItem = weapon
+                For i = 0 To form.ComboBox10.Items.Count - 1
+                    form.ComboBox10.SelectedIndex = i
+                    Dim name = form.ComboBox10.Items(i)
+                    For Each line In form.TextBox11.Lines.Where(Function(l) l <> "")
+                        fromSource.Add(name & " > " & line)
+                    Next
+                    For Each line In form.TextBox10.Lines.Where(Function(l) l <> "")
+                        Dim cut = line.LastIndexOf(" ")
+                        fromTarget.Add(line.Substring(0, cut) & " > " & name & line.Substring(cut))
+                    Next
+                Next
+            Next
+            Assert.Empty(fromSource.Except(fromTarget))
+            Assert.Empty(fromTarget.Except(fromSource))
         End Using
     End Sub
 
