@@ -460,8 +460,9 @@ Partial Public Class Form1
             ComboBox11.Items.Add(CharaClass(i))
             If i <= 29 Then ComboBox12.Items.Add(CharaClass(i))
         Next
-        ComboBox13.Items.AddRange(New String() {"細剣", "小型剣", "長剣", "大型剣", "曲刀", "片手斧", "棍棒", "両手大剣", "刀", _
-            "両手斧", "杖", "打槍", "衝槍", "弓", "体術", "盾", "火術法", "水術法", "風術法", "土術法", "幻術法", "魔術法", "光術法", "闇術法", _
+        ' The 15 weapon skills, then the rest in TextBox15 … TextBox46 order.
+        ComboBox13.Items.AddRange(Skill)
+        ComboBox13.Items.AddRange(New String() {"盾", "火術法", "水術法", "風術法", "土術法", "幻術法", "魔術法", "光術法", "闇術法", _
             "気術法", "邪術法", "サーチ", "発掘", "ﾏﾆﾋﾟｭﾚｰｼｮﾝ", "サバイバル", "隠遁", "交渉"})
         ComboBox14.Items.AddRange(MemberSelect)
         Button30_Click(Me, EventArgs.Empty)
