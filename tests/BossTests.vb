@@ -47,9 +47,7 @@ Public Class BossTests
     Sub LinkPinsRankToProgressRank()
         Using form = Open(1)
             form.ComboBox6.SelectedItem = "キャラ２"
-            For i As Integer = 1 To 26
-                form.Button13.PerformClick()
-            Next
+            Click(form.Button13, 26)
             form.TabControl1.SelectedIndex = 2
             form.ComboBox8.SelectedItem = "地域４"
             form.ComboBox7.SelectedItem = "ボス２４"
@@ -57,9 +55,7 @@ Public Class BossTests
             Assert.Equal(2D, form.NumericUpDown7.Value)
             Assert.Equal(2D, form.NumericUpDown7.Maximum)
             form.TabControl1.SelectedIndex = 1
-            For i As Integer = 1 To 26
-                form.Button13.PerformClick()
-            Next
+            Click(form.Button13, 26)
             Assert.Equal(3D, form.NumericUpDown7.Value)
             Assert.Equal("8000", form.TextBox6.Text)
         End Using

@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Opens the main form as the program does and shows the tab under test, and raises the key
-''' events that a user's typing raises.
+''' Opens the main form as the program does and shows the tab under test, raises the key events
+''' that a user's typing raises, and repeats a user's clicks.
 ''' </summary>
 Module Program
     Function Open(ByVal tab As Integer) As WindowsApplication1.Form1
@@ -23,6 +23,13 @@ Module Program
     Sub EnterPress(ByVal box As TextBox, ByVal text As String)
         box.Text = text
         Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    ''' <summary>Clicks the button the given number of times.</summary>
+    Sub Click(ByVal button As Button, ByVal times As Integer)
+        For i As Integer = 1 To times
+            button.PerformClick()
+        Next
     End Sub
 
     Private Sub Raise(ByVal box As Control, ByVal method As String, ByVal args As EventArgs)

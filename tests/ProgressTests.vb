@@ -5,12 +5,6 @@ Public Class ProgressTests
         Return form
     End Function
 
-    Private Shared Sub Click(ByVal button As Button, ByVal times As Integer)
-        For i As Integer = 1 To times
-            button.PerformClick()
-        Next
-    End Sub
-
     <Fact>
     Sub ChoosingHeroStartsRun()
         Using form = Hero("キャラ４")
