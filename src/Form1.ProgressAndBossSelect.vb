@@ -845,23 +845,21 @@ Partial Public Class Form1
             End Select
         End If
         '以降は通常
-        Dim Replace As Decimal
+        Dim HPRevise As Decimal
         ' Percentage modifier. Example: NumericUpDown6 = 2, rank 9 and BaseRank 7 give 2 * 3 + 2 *
         ' 10 = 26.
-        Replace = NumericUpDown6.Value * 3 + (NumericUpDown7.Value - BaseRank) * 10
+        HPRevise = NumericUpDown6.Value * 3 + (NumericUpDown7.Value - BaseRank) * 10
         ' The modifier is limited to the range -20 to 50.
-        If Replace > 50 Then
-            Replace = 50
-        ElseIf Replace < -20 Then
-            Replace = -20
-        Else
-
+        If HPRevise > 50 Then
+            HPRevise = 50
+        ElseIf HPRevise < -20 Then
+            HPRevise = -20
         End If
         ' The stone bonus is added after the limit, so it can push the total above 50. Example: 50
         ' + 80 = 130 percent, which makes the HP 2.3 times BaseHP.
-        Replace = Replace + DSRevise
+        HPRevise = HPRevise + DSRevise
         ' The fraction is dropped. Example: BaseHP 10000 with a modifier of 26 gives 12600.
-        HPResult = Math.Truncate(BaseHP + BaseHP * Replace / 100)
+        HPResult = Math.Truncate(BaseHP + BaseHP * HPRevise / 100)
         ' Ten stones on Place9(5) replace the computed value with a fixed 90000.
         If DestinyStone = 10 Then
             If ComboBox7.SelectedItem = Place9(5) Then
