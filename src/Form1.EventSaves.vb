@@ -70,15 +70,13 @@ Partial Public Class Form1
         ' Saves slot 1. The flags go to EventData1.csv and the counts to the slot 1 settings, so a
         ' slot is complete only when both parts are written.
         Dim i As Integer
-        Dim EventDate As String
         Dim fileNumber As Integer
 
+        fileNumber = FreeFile()
         ' Relative to the current working directory. The Data folder must already exist, because
         ' FileOpen does not create folders.
-        EventDate = "./Data/EventData1.csv"
-        fileNumber = FreeFile()
         ' Output mode replaces any earlier contents of the file.
-        FileOpen(fileNumber, EventDate, OpenMode.Output)
+        FileOpen(fileNumber, "./Data/EventData1.csv", OpenMode.Output)
 
         ' The file holds only the 54 flags, without names or counts, in this group order. The load
         ' handlers read them back by position, so a change to any group size or order must be made
@@ -131,13 +129,11 @@ Partial Public Class Form1
     Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
 
         Dim i As Integer
-        Dim EventDate As String
         Dim fileNumber As Integer
 
         ' Same layout as slot 1, into EventData2.csv and the slot 2 settings.
-        EventDate = "./Data/EventData2.csv"
         fileNumber = FreeFile()
-        FileOpen(fileNumber, EventDate, OpenMode.Output)
+        FileOpen(fileNumber, "./Data/EventData2.csv", OpenMode.Output)
 
         For i = 0 To 6
             Write(fileNumber, EventCheck1(i))
@@ -184,13 +180,11 @@ Partial Public Class Form1
     Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
 
         Dim i As Integer
-        Dim EventDate As String
         Dim fileNumber As Integer
 
         ' Same layout as slot 1, into EventData3.csv and the slot 3 settings.
-        EventDate = "./Data/EventData3.csv"
         fileNumber = FreeFile()
-        FileOpen(fileNumber, EventDate, OpenMode.Output)
+        FileOpen(fileNumber, "./Data/EventData3.csv", OpenMode.Output)
 
         For i = 0 To 6
             Write(fileNumber, EventCheck1(i))
@@ -357,13 +351,11 @@ Partial Public Class Form1
         ' Loads slot 1 in three steps: the flags from EventData1.csv, then the counts from the
         ' slot 1 settings, then the display refresh.
         Dim i As Integer
-        Dim EventDate As String
         Dim fileNumber As Integer
 
-        EventDate = "./Data/EventData1.csv"
         fileNumber = FreeFile()
         ' Input mode throws if the file does not exist, for example when the slot was never saved.
-        FileOpen(fileNumber, EventDate, OpenMode.Input)
+        FileOpen(fileNumber, "./Data/EventData1.csv", OpenMode.Input)
 
         ' Reads by position in the same group order as the save handlers. If the file is shorter,
         ' Input throws at its end, and the groups read so far are already overwritten.
@@ -416,12 +408,10 @@ Partial Public Class Form1
 
         ' Same steps as slot 1, from EventData2.csv and the slot 2 settings.
         Dim i As Integer
-        Dim EventDate As String
         Dim fileNumber As Integer
 
-        EventDate = "./Data/EventData2.csv"
         fileNumber = FreeFile()
-        FileOpen(fileNumber, EventDate, OpenMode.Input)
+        FileOpen(fileNumber, "./Data/EventData2.csv", OpenMode.Input)
 
         For i = 0 To 6
             Input(fileNumber, EventCheck1(i))
@@ -470,12 +460,10 @@ Partial Public Class Form1
 
         ' Same steps as slot 1, from EventData3.csv and the slot 3 settings.
         Dim i As Integer
-        Dim EventDate As String
         Dim fileNumber As Integer
 
-        EventDate = "./Data/EventData3.csv"
         fileNumber = FreeFile()
-        FileOpen(fileNumber, EventDate, OpenMode.Input)
+        FileOpen(fileNumber, "./Data/EventData3.csv", OpenMode.Input)
 
         For i = 0 To 6
             Input(fileNumber, EventCheck1(i))

@@ -372,11 +372,10 @@ Partial Public Class Form1
 
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         'ｵｰﾌﾞ作成を押した時
-        Dim Event1fin As Object = ListBox1.SelectedItem
         ' Only one earlier multiplier is kept. Discarding any orb in Button33 puts back this
         ' value, not the one that belonged to that orb.
         ReEventMag = EventMag 'アニバーサリーのオーブ作成
-        Select Case Event1fin
+        Select Case ListBox1.SelectedItem
             ' This case must stay first. A used event's text has been blanked to "", so a blank
             ' row could otherwise match a blanked entry in the cases below and make another orb.
             Case ""

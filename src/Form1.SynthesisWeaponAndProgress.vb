@@ -250,12 +250,10 @@ Partial Public Class Form1
 
 
         If CheckBox3.Checked Then
-            Dim boss00 As Object
-            boss00 = ComboBox7.SelectedItem
 
             ' If the chosen boss is Place9(5), the boss selection is cleared and its fields
             ' disabled instead of pinning NumericUpDown7 to the rank.
-            If boss00 = Place9(5) Then
+            If ComboBox7.SelectedItem = Place9(5) Then
                 CheckBox3.Checked = False
                 ComboBox7.SelectedItem = Nothing
                 ComboBox7.Text = "ボス名を選択"
@@ -496,10 +494,8 @@ Partial Public Class Form1
         'ボス名を選択していた場合、維持
 
         If CheckBox3.Checked Then
-            Dim boss01 As Object
-            boss01 = ComboBox7.SelectedItem
 
-            If boss01 = Place9(5) Then
+            If ComboBox7.SelectedItem = Place9(5) Then
                 CheckBox3.Checked = False
                 ComboBox7.SelectedItem = Nothing
                 ComboBox7.Text = "ボス名を選択"
