@@ -870,8 +870,8 @@ Partial Public Class Form1
         If ComboBox7.SelectedItem = Place9(5) Then  'サルーインのみデミアンHP表示
             ' The second HP is 29 percent of the boss HP with the fraction dropped, in whole
             ' numbers so that no rounding of 0.29 loses a point. Example: 12600 gives 3654.
-            TextBox13.Text = HPResult * 29 \ 100
             MaxSaruinHP = HPResult * 29 \ 100
+            TextBox13.Text = MaxSaruinHP
         End If
         MaxHPResult = HPResult
         Saruin = False
